@@ -1,0 +1,5 @@
+Imports Syncfusion.Windows.Forms
+
+Public Class MetroForm2
+
+End Class
