@@ -36,6 +36,6 @@ Public Class PeriodeForm
     End Sub
 
     Private Sub JumlahAwalKasTxt_KeyPress(sender As Object, e As KeyPressEventArgs) Handles JumlahAwalKasTxt.KeyPress
-        GlobalFunction.doEnter(e.KeyChar)
+        GlobalFunction.doEnter(AscW(e.KeyChar))
     End Sub
 End Class

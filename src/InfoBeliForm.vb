@@ -1,0 +1,2 @@
+Public Class InfoBeliForm
+End Class

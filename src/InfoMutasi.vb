@@ -1,0 +1,2 @@
+Public Class InfoMutasi
+End Class

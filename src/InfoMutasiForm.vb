@@ -1,0 +1,2 @@
+Public Class InfoMutasiForm
+End Class

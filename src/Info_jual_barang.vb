@@ -1,0 +1,2 @@
+Public Class Info_jual_barang
+End Class

@@ -1,0 +1,2 @@
+Public Class PembayaranForm
+End Class

@@ -1,0 +1,2 @@
+Public Class PrinterForm
+End Class

@@ -1,0 +1,2 @@
+Public Class RepackForm1
+End Class

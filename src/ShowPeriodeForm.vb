@@ -1,0 +1,2 @@
+Public Class ShowPeriodeForm
+End Class

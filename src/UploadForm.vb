@@ -1,0 +1,2 @@
+Public Class UploadForm
+End Class

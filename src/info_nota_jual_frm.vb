@@ -1,0 +1,2 @@
+Public Class info_nota_jual_frm
+End Class
