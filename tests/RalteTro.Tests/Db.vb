@@ -11,7 +11,7 @@ Module Db
         If settingsSet Then Return
         With RalteTro.My.MySettings.Default
             .Server = "127.0.0.1"
-            .Database = "raltetrodb"
+            .Database = If(Environment.GetEnvironmentVariable("RALTETRO_DB"), "raltetrodb")
             .user = "raltetro"
             .password = "raltetro"
             .printerbesar = "PDF"
