@@ -10,13 +10,17 @@ Public Class Login_Form
             MDI.SebagaiStatus.Text = user.Hakakses_Field
             user.CloseKoneksi()
             Dim JualForm As JualClass = New JualClass
-            ' Disposed before the printer prompt so that dialog shows alone.
-            Me.Dispose()
+            ' Hidden before the printer prompt so that dialog shows alone, then closed and disposed:
+            ' under Mono a dialog opened after its caller's Dispose closes at once, and a dialog
+            ' disposed without Close leaves the main window disabled.
+            Me.Hide()
 
             ' Asks for a printer only while none is saved.
             If My.Settings.printerbesar = ("") Then
                 PrinterForm.ShowDialog()
             End If
+            Me.Close()
+            Me.Dispose()
 
         Else
             MessageBox.Show("User / Password Tidak Sesuai", "Gagal Login", MessageBoxButtons.OK, MessageBoxIcon.Warning)

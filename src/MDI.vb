@@ -38,6 +38,10 @@ Public Class MDI
         End Try
 
     End Sub
+    ' Mono draws the MDI client area over the sync panel that shares its place, once the window shows.
+    Private Sub MDI_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        SplitContainer1.BringToFront()
+    End Sub
     Private Sub StartApps()
         MasterBrg = New BarangClass
         PeriodeKasir = New PeriodeKasirClass
