@@ -10,13 +10,15 @@ Public Class Login_Form
             MDI.SebagaiStatus.Text = user.Hakakses_Field
             user.CloseKoneksi()
             Dim JualForm As JualClass = New JualClass
-            ' Disposed before the printer prompt so that dialog shows alone.
-            Me.Dispose()
+            ' Hidden before the printer prompt so that dialog shows alone, and disposed after it
+            ' (Mono ends the next modal loop, not this one, when a dialog is disposed in its handler).
+            Me.Hide()
 
             ' Asks for a printer only while none is saved.
             If My.Settings.printerbesar = ("") Then
                 PrinterForm.ShowDialog()
             End If
+            Me.Dispose()
 
         Else
             MessageBox.Show("User / Password Tidak Sesuai", "Gagal Login", MessageBoxButtons.OK, MessageBoxIcon.Warning)

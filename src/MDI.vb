@@ -23,6 +23,9 @@ Public Class MDI
             FSCek()
             StartApps()
             Login_Form.ShowDialog()
+            ' Mono leaves a form disabled after a dialog shown from its Load; toggling Enabled restores it.
+            Enabled = False
+            Enabled = True
 
             If My.Settings.sinkron > 0 Then
                 TimerSync.Enabled = True

@@ -18,11 +18,12 @@ Public Class PeriodeForm
                 MessageBox.Show($"Periode Kasir dengan User {Pkasir.FUserId}", "Periode Kasir", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
                 JualForm.UserPeriodeBtn.Text = Pkasir.FUserAktif
                 JualForm.PeriodeBtn.Text = Pkasir.FTransaksiAktif
-                ' The form is disposed before the sales screen opens modally. The handler keeps
-                ' running, and Pkasir is still read afterwards.
-                Me.Dispose()
+                ' The form is hidden while the sales screen is open and disposed after it: Mono
+                ' ends the next modal loop, not this one, when a dialog is disposed in its handler.
+                Me.Hide()
                 MDI.SebagaiStatus.Text = Pkasir.FTransaksiAktif
                 JualForm.ShowDialog()
+                Me.Dispose()
             Else
                 ' tdk ada 
                 MessageBox.Show("User Id dan Password Tidak Sesuai", "Gagal Verifikasi", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)

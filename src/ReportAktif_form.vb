@@ -116,7 +116,7 @@ Public Class ReportAktif_form
         StringToPrint2 = Space((panjang2 - Pjg) / 2)
         TextToPrint = TextToPrint & StringToPrint2 & StringToPrint & vbCrLf
 
-        StringToPrint = "No. Periode  :" & DTmaster(0)("kunci").ToString & vbCrLf
+        StringToPrint = "No. Periode  :" & DTmaster(0)("noperiode").ToString & vbCrLf
         StringToPrint = StringToPrint & "Tanggal      :" & DTmaster(0)("tanggal").ToString & vbCrLf
         StringToPrint = StringToPrint & "User ID      :" & DTmaster(0)("userid").ToString & vbCrLf
 
