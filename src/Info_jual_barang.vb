@@ -37,6 +37,7 @@ Public Class Info_jual_barang
     End Sub
 
     Private Sub TutupBtn_Click(sender As Object, e As EventArgs) Handles TutupBtn.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -18,6 +18,7 @@ Public Class Login_Form
             If My.Settings.printerbesar = ("") Then
                 PrinterForm.ShowDialog()
             End If
+            Me.Close()
             Me.Dispose()
 
         Else

@@ -59,6 +59,8 @@ Public Class PembayaranForm
             Cetak()
             .MulaiTransaksi()
         End With
+        ' Closed before disposing: under Mono a dialog disposed in its own handler leaves its owner disabled.
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -94,6 +96,7 @@ Public Class PembayaranForm
     End Sub
 
     Private Sub BatalBtn_Click(sender As Object, e As EventArgs) Handles BatalBtn.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -23,6 +23,7 @@ Public Class PeriodeForm
                 Me.Hide()
                 MDI.SebagaiStatus.Text = Pkasir.FTransaksiAktif
                 JualForm.ShowDialog()
+                Me.Close()
                 Me.Dispose()
             Else
                 ' tdk ada 

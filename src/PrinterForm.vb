@@ -17,6 +17,7 @@ Public Class PrinterForm
         My.Settings.printerbarcode = PrinterBarcodeCmb.Text
         My.Settings.Save()
         MessageBox.Show("Setting Printer Tersimpan", "Printer", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -31,6 +32,7 @@ Public Class PrinterForm
     End Sub
 
     Private Sub BatalBtn_Click(sender As Object, e As EventArgs) Handles BatalBtn.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class

@@ -17,6 +17,7 @@ Public Class ShowPeriodeForm
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -31,6 +32,7 @@ Public Class ShowPeriodeForm
             ' not this one, when a dialog is disposed in its handler.
             Me.Hide()
             JualForm.ShowDialog()
+            Me.Close()
             Me.Dispose()
         Else
             MessageBox.Show("Password Tidak Sesuai dengan UserID", "Cek Password", MessageBoxButtons.OK, MessageBoxIcon.Information)

@@ -55,6 +55,7 @@ Public Class info_nota_jual_frm
     End Sub
 
     Private Sub TutupBtn_Click(sender As Object, e As EventArgs) Handles TutupBtn.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 
