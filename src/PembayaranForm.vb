@@ -77,7 +77,7 @@ Public Class PembayaranForm
                 Nota.PrintHeader2(Toko.nama, Toko.alamat, Toko.telp, Jual.FKunciTran, Tgl, .UserPeriodeBtn.Text)
                 For a = 0 To .DGV.RowCount - 1
                     Nota.PrintItem2(CStr(.DGV.Rows(a).Cells(2).Value), CStr(.DGV.Rows(a).Cells(4).Value), CStr(.DGV.Rows(a).Cells(5).Value),
-                                    NumToCurr(.DGV.Rows(a).Cells(9).Value), CStr(.DGV.Rows(a).Cells(7).Value), CStr(.DGV.Rows(a).Cells(8).Value))
+                                    NumToCurr(.DGV.Rows(a).Cells(9).Value), CStr(CInt(.DGV.Rows(a).Cells(7).Value)), CStr(CInt(.DGV.Rows(a).Cells(8).Value)))
                 Next
                 Nota.Footer2(NumToCurr(.JumlahNotaTxt.Text), NumToCurr(.PotonganTxt.Text), NumToCurr(.BiayaKirimTxt.Text),
                              NumToCurr(.TotalTxt.Text), NumToCurr(BayarTxt.Text), NumToCurr(KembaliTxt.Text))

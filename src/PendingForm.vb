@@ -102,11 +102,14 @@ Public Class PendingForm
     End Sub
 
     Private Sub TutupBtn_Click(sender As Object, e As EventArgs) Handles TutupBtn.Click
+        ' Closed before disposing: under Mono a dialog disposed in its own handler leaves its owner disabled.
+        Me.Close()
         Me.Dispose()
     End Sub
     Private Sub PembayaranBtn_Click(sender As Object, e As EventArgs) Handles PembayaranBtn.Click
         Dim Kunci As String = DG1.Rows(DG1.CurrentRow.Index).Cells(0).Value
         Call TampilTran(Kunci)
+        Me.Close()
         Me.Dispose()
     End Sub
     Private Sub HapusItem_Click(sender As Object, e As EventArgs) Handles HapusItem.Click

@@ -73,4 +73,130 @@ Public Class SaleTests
         Assert.Equal(0, j.DGV.RowCount)
         j.Dispose()
     End Sub
+
+    <Fact>
+    Sub ChosenOpenPeriodWithItsPasswordOpensTheSalesScreen()
+        Db.Exec("delete from periodekasir where noperiode=9041; insert into periodekasir (noperiode,userid,jumlahawalkas) values (9041,'KASIR1',0)")
+        Dim f = Forms.ShowPeriodeForm
+        f.Show()
+        Dim row = f.DataGridView1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = "9041")
+        f.DataGridView1.CurrentCell = row.Cells(0)
+        f.PasswordTxt.Text = "salah"
+        Assert.Contains("Cek Password: Password Tidak Sesuai dengan UserID", Ui.Run(Sub() f.simpan_btn.PerformClick()))
+        Dim seen As String = Nothing
+        f.PasswordTxt.Text = "kasir1"
+        Ui.Run(Sub() f.simpan_btn.PerformClick(),
+               Sub(w)
+                   Dim j = TryCast(w, JualForm)
+                   If j Is Nothing Then Return
+                   seen = j.PeriodeBtn.Text & "/" & j.UserPeriodeBtn.Text
+                   j.Close()
+               End Sub)
+        Db.Exec("delete from periodekasir where noperiode=9041")
+        Assert.Equal("9041/KASIR1", seen)
+        Assert.True(f.IsDisposed)
+    End Sub
+
+    <Fact>
+    Sub ParkedSaleResumedAndPaidIsRetired()
+        Items()
+        Dim j = Sale("SALEB", 1)
+        j.CustomerNotaTXT.Text = "Parkir Uji"
+        j.PendingBtn.PerformClick()
+        Assert.Equal(0, j.DGV.RowCount)
+        Dim parked = CStr(Db.Scalar("select kunci from nota_temp where customer='Parkir Uji' and status=0 order by tgl desc limit 1"))
+        Assert.Equal("SALEB 1", CStr(Db.Scalar($"select concat(kodebrg,' ',qty) from detailnota_temp where kunci='{parked}'")))
+        Ui.Run(Sub() j.LoadPendingBtn.PerformClick(),
+               Sub(w)
+                   Dim p = TryCast(w, PendingForm)
+                   If p Is Nothing Then Return
+                   p.DG1.CurrentCell = p.DG1.Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(0).Value) = parked).Cells(0)
+                   p.PembayaranBtn.PerformClick()
+               End Sub)
+        Assert.Equal("Parkir Uji", j.CustomerNotaTXT.Text)
+        Assert.Equal(4000D, j.TotalTxt.DecimalValue)
+        Pay(j, "5000")
+        Assert.Equal(1, CInt(Db.Scalar($"select status from nota_temp where kunci='{parked}'")))
+        Assert.Equal(29.0, CDbl(Db.Scalar("select stok1 from masterbrg where kodebrg='SALEB'")))
+        j.Dispose()
+    End Sub
+
+    <Fact>
+    Sub HistoryFormsShowTheSaleAndTheItemsPrice()
+        Items()
+        Dim j = Sale("SALEA", 1)
+        j.CustomerNotaTXT.Text = "Riwayat Uji"
+        Dim key = j.NomerNotaTxt.Text
+        Pay(j, "4500")
+        Dim h = Forms.info_nota_jual_frm
+        h.Show()
+        h.CustomerTxt.Text = "Riwayat Uji"
+        h.TampilBtn.PerformClick()
+        Assert.Equal(key, CStr(h.DG1.Rows(0).Cells(0).Value))
+        h.DG1.CurrentCell = h.DG1.Rows(0).Cells(1)
+        Assert.Equal("SALEA", CStr(h.DG2.Rows(0).Cells(1).Value))
+        h.TutupBtn.PerformClick()
+        j.KodeBarangTXT.Text = "SALEA"
+        Dim b = Forms.Info_jual_barang
+        b.Show()
+        Assert.Equal("Sabun Uji", b.NamaLabel.Text)
+        Assert.Equal(key, CStr(b.DGV.Rows(0).Cells(0).Value))
+        Assert.Equal(5000D, CDec(b.DGV.Rows(0).Cells(4).Value))
+        b.TutupBtn.PerformClick()
+        j.Dispose()
+    End Sub
+
+    <Fact>
+    Sub PrintersAreSavedAndTestPrinted()
+        Dim f = Forms.PrinterForm
+        f.Show()
+        f.PrinterKecilCmb.Text = "SALETEST"
+        Dim before = If(IO.Directory.Exists(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "spool", "SALETEST")), 1, 0)
+        f.TestKecilBtn.PerformClick()
+        Dim printed = IO.Directory.GetFiles(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "spool", "SALETEST"))
+        Assert.Contains(printed, Function(p) IO.File.ReadAllText(p).StartsWith("Helo World"))
+        Ui.Run(Sub() f.SimpanBtn.PerformClick())
+        Assert.Equal("SALETEST", RalteTro.My.MySettings.Default.printerkecil)
+        RalteTro.My.MySettings.Default.printerkecil = "PDF"
+    End Sub
+
+    ' Rules: retail lines take the item discount and are cut to a multiple of 10; a grid discount
+    ' cascades on the rest; a returned line goes back to stock only when exchanged (kenapaRetur 0);
+    ' sale keys count up from 1.10000.<store>.
+    <Fact>
+    Sub LineTotalsReturnsAndSaleKey()
+        Items()
+        Db.Exec("update masterbrg set hargajualp4=12345 where kodebrg='SALEA'")
+        Dim j As JualForm = Nothing
+        Assert.Empty(Ui.Run(Sub() j = Sale("SALEA", 2)))
+        Assert.Equal("22,220", CStr(j.DGV.Rows(0).Cells(9).Value))
+        j.DGV.Rows(0).Cells(8).Value = "5"
+        Assert.Equal(21100D, CDec(j.DGV.Rows(0).Cells(9).Value))
+        j.Dispose()
+
+        Dim t As New JualClass
+        Dim key = t.KunciTransaksi(1)
+        Assert.Matches("^1\.1\d{4}\.1$", key)
+        t.FKunciTran = key
+        t.FModeTransaksi = ModeTransaksi.Penjualan
+        t.FCustomer = "Retur Uji"
+        t.FKeterangan = ""
+        t.FUserId = "KASIR1"
+        t.FNoPeriode = "0"
+        t.DFNoUrut = "1"
+        t.Lokasi = 1
+        Dim said = Ui.Run(Sub()
+                              t.NewTrans(1)
+                              For Each r In {New With {.kode = "SALEA", .why = 0}, New With {.kode = "SALEB", .why = 1}}
+                                  t.DFKodeBrg = r.kode
+                                  t.DFQty = -2
+                                  t.kenapaRetur = r.why
+                                  t.InsertItem()
+                              Next
+                          End Sub)
+        Assert.Empty(said)
+        Assert.Equal("52|30", CStr(Db.Scalar("select group_concat(stok1 order by kodebrg separator '|') from masterbrg where kodebrg in ('SALEA','SALEB')")))
+        Assert.Equal(2, CInt(Db.Scalar($"select count(*) from kartustok1 where noreferensi='{key}'")))
+        Assert.Equal(CInt(Mid(key, 3, 5)) + 1, CInt(Mid(t.KunciTransaksi(1), 3, 5)))
+    End Sub
 End Class
