@@ -262,6 +262,8 @@ Public Class ReportAktif_form
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        ' Closed before disposing: under Mono a dialog disposed in its own handler leaves its owner disabled.
+        Me.Close()
         Me.Dispose()
     End Sub
 
