@@ -116,7 +116,7 @@ Public Class ReportAktif_form
         StringToPrint2 = Space((panjang2 - Pjg) / 2)
         TextToPrint = TextToPrint & StringToPrint2 & StringToPrint & vbCrLf
 
-        StringToPrint = "No. Periode  :" & DTmaster(0)("kunci").ToString & vbCrLf
+        StringToPrint = "No. Periode  :" & DTmaster(0)("noperiode").ToString & vbCrLf
         StringToPrint = StringToPrint & "Tanggal      :" & DTmaster(0)("tanggal").ToString & vbCrLf
         StringToPrint = StringToPrint & "User ID      :" & DTmaster(0)("userid").ToString & vbCrLf
 
@@ -262,6 +262,8 @@ Public Class ReportAktif_form
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        ' Closed before disposing: under Mono a dialog disposed in its own handler leaves its owner disabled.
+        Me.Close()
         Me.Dispose()
     End Sub
 
