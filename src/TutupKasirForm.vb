@@ -2,13 +2,9 @@ Public Class TutupKasirForm
     Dim Pkasir As New PeriodeKasirClass
     Dim Rekap As New RekapClass
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
     Dim seharusnya, setoran, untukkas, sisa As Decimal
-    ''' <summary>
-    ''' Pkasir.FJumahAwalKas is read here but never loaded, so it must already hold this period's
-    ''' opening cash.
-    ''' </summary>
     Private Sub NoPeriodeTxt_TextChanged(sender As Object, e As EventArgs) Handles NoPeriodeTxt.TextChanged
         'hitung total transaksi
         Rekap.TotalPerPeriode(NoPeriodeTxt.Text)
@@ -16,6 +12,7 @@ Public Class TutupKasirForm
 
         TotalTransaksiTxt.Text = Rekap.FTotalTransaksiPerPeriode
         TotalKeluarTxt.Text = Rekap.FTotalPengeluaranPerPeriode
+        Pkasir.FJumahAwalKas = MySql.Data.MySqlClient.MySqlHelper.ExecuteScalar(Pkasir.MySqlKoneksi, "Select jumlahawalkas from periodekasir where noperiode=@noperiode", New MySql.Data.MySqlClient.MySqlParameter("@noperiode", NoPeriodeTxt.Text))
         JumlahAwalKasTxt.Text = Pkasir.FJumahAwalKas
         ' Example: 500,000 opening + 2,000,000 sales - 300,000 paid out = 2,200,000.
         seharusnya = Convert.ToDecimal(Pkasir.FJumahAwalKas) + Convert.ToDecimal(Rekap.FTotalTransaksiPerPeriode) - Convert.ToDecimal(Rekap.FTotalPengeluaranPerPeriode)
@@ -53,7 +50,7 @@ Public Class TutupKasirForm
             d.Parameters.AddWithValue("@noperiode", NoPeriodeTxt.Text)
             d.ExecuteNonQuery()
             MessageBox.Show("Peride Kasir Telah Ditutup", "Konfirmasi", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            Me.Dispose()
+            Me.Close()
         End If
 
     End Sub

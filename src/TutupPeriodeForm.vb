@@ -40,6 +40,7 @@ Public Class TutupPeriodeForm
             TutupKasirForm.TanggalTxt.Text = tanggal
             Me.Dispose()
             TutupKasirForm.ShowDialog()
+            TutupKasirForm.Dispose()
         Else
             MessageBox.Show("Password Tidak Sesuai dengan UserID", "Cek Password", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
