@@ -78,7 +78,9 @@ Public Class BarangClass
             .Connection = MySqlKoneksi}
 
         Dim NoTemp As String
-        NoTemp = MyCmd.ExecuteScalar
+        ' On an empty masterbrg Max(nobrg)+1 is NULL, so the first item gets number 1.
+        Dim MaxNo As Object = MyCmd.ExecuteScalar
+        NoTemp = If(IsDBNull(MaxNo), "1", MaxNo)
         KodeBrgBaru_cl.KodeBrgNew = Right(String.Format("0000000{0}", NoTemp), 7)
         KodeBrgBaru_cl.KodeBrgAngka = NoTemp
     End Sub

@@ -35,7 +35,7 @@ Public Class InputBarangForm
         MOdeForm = False
     End Sub
 
-    Private Sub KodeBarangTxt_LostFocus(sender As Object, e As EventArgs)
+    Private Sub KodeBarangTxt_LostFocus(sender As Object, e As EventArgs) Handles KodeBarangTxt.LostFocus
         ' The duplicate check runs only for a new item: the code is non-empty and UpdateTxt is
         ' empty.
         If Not KodeBarangTxt.Text = "" And UpdateTxt.Text = "" Then
@@ -101,9 +101,10 @@ Public Class InputBarangForm
         MasterBrg.FHargajual1 = HargaP1Dec.DecimalValue
         MasterBrg.FHargajual2 = HargaP2Dec.DecimalValue
         MasterBrg.HargaP4 = HargaP4Dec.DecimalValue
-        ' An empty or non-numeric Diskon 1 box raises InvalidCastException here, before anything
+        ' An empty or non-numeric Diskon box raises InvalidCastException here, before anything
         ' is written.
         MasterBrg.FDiskon1 = CType(TextBoxDavid2.Text, Decimal)
+        MasterBrg.FDiskon2 = CType(TextBoxDavid3.Text, Decimal)
         MasterBrg.FTglAwal = Now.Date.ToString("yyyy-MM-dd")
         MasterBrg.Fketerangan = KeteranganBarangTxt.Text
 
