@@ -230,10 +230,25 @@ Namespace Microsoft.Reporting.WinForms
         Public Sub SetDisplayMode(mode As DisplayMode)
         End Sub
 
-        ' Shows the report's rows; does nothing before a report is set. Like the real viewer it shows a processing
+        Private refreshPending As Boolean
+
+        Private Sub PendingRefresh()
+            refreshPending = False
+            If Not String.IsNullOrEmpty(LocalReport.ReportPath) Then RefreshReport()
+        End Sub
+
+        ' Shows the report's rows (see above for a refresh before a report is set). Like the real viewer it shows a processing
         ' error (e.g. a missing .rdlc) inside itself instead of throwing.
         Public Sub RefreshReport()
-            If String.IsNullOrEmpty(LocalReport.ReportPath) Then Return
+            If String.IsNullOrEmpty(LocalReport.ReportPath) Then
+                ' Like the real viewer, which processes the report after the caller returns, a report set right after
+                ' this call still shows (forms call RefreshReport in Load before they set the report).
+                If IsHandleCreated AndAlso Not refreshPending Then
+                    refreshPending = True
+                    BeginInvoke(New Action(AddressOf PendingRefresh))
+                End If
+                Return
+            End If
             Try
                 grid.DataSource = LocalReport.ReportTable()
                 grid.AutoResizeColumns()
