@@ -357,7 +357,7 @@ Public Class MDI
     End Sub
 
     Private Sub AturLokasiStokToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AturLokasiStokToolStripMenuItem.Click
-        AksesBos_Form.NamaFormTxt.Text = " StokAliasFrm"
+        AksesBos_Form.NamaFormTxt.Text = "StokAliasFrm"
         AksesBos_Form.ShowDialog()
     End Sub
 
