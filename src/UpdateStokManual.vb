@@ -26,6 +26,8 @@ Public Class UpdateStokManual
             For Each ITEM As DataRow In SatuanTable.Rows
                 ComboStok.Items.Add(ITEM(0))
             Next
+            ' The company's own location is chosen until the user picks another.
+            ComboStok.SelectedIndex = IdLokasi - 1
             ConDB.Close()
         End Using
         ' The same table stays bound to the grid, so old rows are cleared to stop Fill from
