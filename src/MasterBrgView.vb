@@ -155,6 +155,8 @@ Public Class MasterBrgView
                 Dim dr As New DataTable
                 dr.Rows.Clear()
                 dr.Load(MySqlHelper.ExecuteReader(varConString, String.Format("select id,masuk,keluar,saldo from kartustok{0} where kodebrg=@kodebrg order by id", lksidx), New MySqlParameter("kodebrg", kodebrg)))
+                ' An item with no card rows at this location has no chain to rebuild.
+                If dr.Rows.Count = 0 Then Continue For
                 ' The first card row by id is the opening entry; with masuk 10 and keluar 0 its
                 ' balance becomes 10.
                 Dim idxawal As Double = dr(0)("id")
