@@ -8,7 +8,7 @@ Public Class ApplyForm
     Dim Lokasi As String = MasterBrg.Company.idToko
 
     Private Sub ApplyForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        MDI.MasterBrg.Upload.DataHistoryMaster()
+        MDI.FSCek()
         Me.Dispose()
     End Sub
 
@@ -53,7 +53,7 @@ Public Class ApplyForm
 
     Private Sub TutupForm_Click(sender As Object, e As EventArgs) Handles TutupForm.Click
         'Update Sync Histroy
-        MDI.MasterBrg.Upload.DataHistoryMaster()
+        MDI.FSCek()
         Me.Dispose()
     End Sub
 

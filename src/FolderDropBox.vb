@@ -63,7 +63,7 @@ Public Class FolderDropBox
         If dr(0) = 0 Then
             Dim SQL As String = "INSERT INTO sync_mutasi
                          (filename, status)
-                        VALUES     (@filename, 'NOT APPLY')"
+                        VALUES     (@filename, 'BELUM APPLY')"
             Dim Pfile As New MySqlParameter("filename", file)
             MySqlHelper.ExecuteNonQuery(varConString, SQL, Pfile)
             jmlhRec = jmlhRec + 1

@@ -5,12 +5,12 @@ Public Class InfoMutasiC
         Dim qry As String = "SELECT idsync, filename,date_format(waktu,'%d-%m-%Y') tanggal, status
                FROM sync_mutasi where waktu BETWEEN @tgl1 and @tgl2 order by waktu"
         Dim tbl = New DataTable
-        ' Time of day in both dates is ignored; range runs from 00:00 on tgl1 through 23:00 on
+        ' Time of day in both dates is ignored; range runs from 00:00 on tgl1 through the end of
         ' tgl2, inclusive.
         Dim mprm() As MySqlParameter = New MySqlParameter() _
         {
         New MySqlParameter("tgl1", tgl1.ToString("yyyy-MM-dd 00:00")),
-            New MySqlParameter("tgl2", tgl2.ToString("yyyy-MM-dd 23:00"))
+            New MySqlParameter("tgl2", tgl2.ToString("yyyy-MM-dd 23:59:59"))
         }
         tbl.Load(Await MySqlHelper.ExecuteReaderAsync(varConString, qry, mprm))
         Return tbl

@@ -987,7 +987,7 @@ Public Class JualClass
         Catch ex As Exception
             ' On any failure the error is e-mailed, shown, and False is returned.
             Dim eml As New EmailClass
-            eml.SendMail("Error Mutasi", ex.Message)
+            eml.SendMail(ex.Message, "Error Mutasi")
             MsgBox(ex.Message)
             Return False
         End Try

@@ -224,13 +224,14 @@ Public Class MDI
     Private Sub DGMutasi_DoubleClick(sender As Object, e As EventArgs) Handles DGMutasi.DoubleClick
         Try
             Dim i As Integer = DGMutasi.CurrentRow.Index
-            ' A mutation already marked APPLY opens with PembelianBtn disabled. Any other status
-            ' opens with its filename as the title and its Waktu as the date.
+            ' Both open with the filename as the title. A mutation already marked APPLY opens with
+            ' PembelianBtn disabled; any other status also gets its Waktu as the date.
             If Not DGMutasi.Item(3, i).Value = "APPLY" Then
                 TerimaMutasiForm.Text = DGMutasi.Rows(i).Cells(1).Value
                 TerimaMutasiForm.TanggalMutasi.Value = DGMutasi.Item(2, DGMutasi.CurrentCell.RowIndex).Value
                 TerimaMutasiForm.ShowDialog()
             Else
+                TerimaMutasiForm.Text = DGMutasi.Rows(i).Cells(1).Value
                 TerimaMutasiForm.PembelianBtn.Enabled = False
                 TerimaMutasiForm.ShowDialog()
             End If

@@ -69,7 +69,7 @@ Public Class MutasiClass
         '** mengurangi lokasi
         Dim arlokasi() As String = Split(s_lokasi)
         Dim arvalue() As String = Split(s_value)
-        For x As Integer = 0 To UBound(arlokasi) - 1
+        For x As Integer = 0 To UBound(arlokasi)
             Dim qtyout As Double = Convert.ToDouble(Replace(arvalue(x), ",", "."))
             kartustok.FNoReferensi = kunci_cl
             kartustok.FKodeBrg = kodebrg_cl

@@ -84,6 +84,7 @@ Public Class TerimaMutasiForm
         ' The transfer is marked APPLY only after every ticked detail has been inserted.
         Mutasi.ExecSQL(String.Format("update sync_mutasi set status='APPLY' where filename='{0}'", MySqlHelper.EscapeString(Me.Text)))
 
+        MDI.FSCek()
         MessageBox.Show("Perubahan Telah Dilakukan", "Konfirmasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Me.Dispose()
     End Sub
