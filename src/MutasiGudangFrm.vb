@@ -111,9 +111,9 @@ Public Class MutasiGudangFrm
         Dim Jumlah As Integer = harga * qty
         s_lokasi = sync_data
         s_value = ""
-        ' Values go in by position. SimpanMutasi and ItemsToBePrinted read cells 0, 1, 2, 3 and 4
-        ' as number, code, name, unit and quantity, so keep this order.
-        DGV.Rows.Add(New String() {NO, kode, nama, satuan, qty, NumToCurr(harga), nilaidiskon, NumToCurr(Jumlah), HargaBeliTxt.Text, lokasi, s_lokasi, s_value})
+        ' Values go in by position, one per grid column (8). SimpanMutasi and ItemsToBePrinted read
+        ' cells 0, 1, 2, 3 and 4 as number, code, name, unit and quantity, hitungTotal cell 7.
+        DGV.Rows.Add(New String() {NO, kode, nama, satuan, qty, NumToCurr(harga), nilaidiskon, NumToCurr(Jumlah)})
         DGV.FirstDisplayedScrollingRowIndex = DGV.Rows.Count - 1
     End Sub
 

@@ -24,7 +24,8 @@ Public Class TerimaMutasiForm
         ' Header fields come from the first row only. An empty file throws here, and Load's catch
         ' reports it.
         NomerNotaTxt.Text = XmlData(0)("kunci")
-        TanggalMutasi.Text = XmlData(0)("tgl")
+        ' The sender writes tgl as MySQL's '%d-%M-%Y', e.g. "05-March-2025" (English month names).
+        TanggalMutasi.Value = Date.ParseExact(XmlData(0)("tgl"), "dd-MMMM-yyyy", Globalization.CultureInfo.InvariantCulture)
         CustomerNotaTXT.Text = XmlData(0)("userid")
         Dim noR As Integer = XmlData.Rows.Count - 1
         For noRow As Integer = 0 To noR
