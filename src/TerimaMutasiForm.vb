@@ -24,7 +24,8 @@ Public Class TerimaMutasiForm
         ' Header fields come from the first row only. An empty file throws here, and Load's catch
         ' reports it.
         NomerNotaTxt.Text = XmlData(0)("kunci")
-        TanggalMutasi.Text = XmlData(0)("tgl")
+        ' The sender writes tgl as MySQL's '%d-%M-%Y', e.g. "05-March-2025" (English month names).
+        TanggalMutasi.Value = Date.ParseExact(XmlData(0)("tgl"), "dd-MMMM-yyyy", Globalization.CultureInfo.InvariantCulture)
         CustomerNotaTXT.Text = XmlData(0)("userid")
         Dim noR As Integer = XmlData.Rows.Count - 1
         For noRow As Integer = 0 To noR
@@ -84,6 +85,7 @@ Public Class TerimaMutasiForm
         ' The transfer is marked APPLY only after every ticked detail has been inserted.
         Mutasi.ExecSQL(String.Format("update sync_mutasi set status='APPLY' where filename='{0}'", MySqlHelper.EscapeString(Me.Text)))
 
+        MDI.FSCek()
         MessageBox.Show("Perubahan Telah Dilakukan", "Konfirmasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Me.Dispose()
     End Sub
