@@ -15,10 +15,12 @@ Public Class AksesBos_Form
                 Dim NewFrm As New Form
                 NewFrm = CreateObjectInstance(StringHasil)
                 NewFrm.Show(MDI)
-                Dispose()
+                ' Closed, then disposed from the message queue: under Mono a modal form disposed here
+                ' never ends its dialog.
+                BeginInvoke(New MethodInvoker(AddressOf Dispose)) : Close()
             Catch ex As Exception
                 MessageBox.Show("Form Tidak Dapat Di buka Karena " & ex.Message, "Konfirmasi")
-                Dispose()
+                BeginInvoke(New MethodInvoker(AddressOf Dispose)) : Close()
             End Try
         Else
             MessageBox.Show("Password Anda Tidak Sesuai", "Password Salah", MessageBoxButtons.OK, MessageBoxIcon.Error)

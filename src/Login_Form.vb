@@ -10,8 +10,9 @@ Public Class Login_Form
             MDI.SebagaiStatus.Text = user.Hakakses_Field
             user.CloseKoneksi()
             Dim JualForm As JualClass = New JualClass
-            ' Disposed before the printer prompt so that dialog shows alone.
-            Me.Dispose()
+            ' Closed before the printer prompt so that dialog shows alone (under Mono a modal form
+            ' disposed here never ends its dialog).
+            Me.Close()
 
             ' Asks for a printer only while none is saved.
             If My.Settings.printerbesar = ("") Then
