@@ -473,9 +473,6 @@ Public Class MDI
                 Return
             End If
 
-            ' Set before Start so that a close triggered by the updater skips the confirmation and
-            ' the backup.
-            nobackup = True
             Me.Cursor = Cursors.WaitCursor
 
             ' Removing first keeps one subscription after repeated clicks, so each check shows its
@@ -489,11 +486,6 @@ Public Class MDI
             MessageBox.Show("Gagal memeriksa pembaruan: " & ex.Message, "Update", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Me.Cursor = Cursors.Default
-            nobackup = True
-            ' The Finally block also runs after the Return above and after a failed check. Every
-            ' path through this handler therefore ends the UI thread, and nobackup makes
-            ' FormClosing skip the prompt and backup.
-            Application.ExitThread()
         End Try
     End Sub
 
@@ -530,7 +522,12 @@ Public Class MDI
 
                 Case DialogResult.Yes
                     Try
-                        AutoUpdater.DownloadUpdate(args)
+                        ' True when the program must end for the update; the close then skips the
+                        ' confirmation and the backup.
+                        If AutoUpdater.DownloadUpdate(args) Then
+                            nobackup = True
+                            Application.ExitThread()
+                        End If
                     Catch ex As Exception
                         MessageBox.Show("Gagal mengunduh update: " & ex.Message, "Update", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
