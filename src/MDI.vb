@@ -301,6 +301,8 @@ Public Class MDI
     End Sub
 
     Private Sub LogutKasirToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LogutKasirToolStripMenuItem.Click
+        ' The login closed at the last login is kept, with its user and password; a new one opens.
+        Login_Form.Dispose()
         Login_Form.ShowDialog()
     End Sub
 
@@ -479,9 +481,6 @@ Public Class MDI
                 Return
             End If
 
-            ' Set before Start so that a close triggered by the updater skips the confirmation and
-            ' the backup.
-            nobackup = True
             Me.Cursor = Cursors.WaitCursor
 
             ' Removing first keeps one subscription after repeated clicks, so each check shows its
@@ -495,11 +494,6 @@ Public Class MDI
             MessageBox.Show("Gagal memeriksa pembaruan: " & ex.Message, "Update", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             Me.Cursor = Cursors.Default
-            nobackup = True
-            ' The Finally block also runs after the Return above and after a failed check. Every
-            ' path through this handler therefore ends the UI thread, and nobackup makes
-            ' FormClosing skip the prompt and backup.
-            Application.ExitThread()
         End Try
     End Sub
 
@@ -536,7 +530,12 @@ Public Class MDI
 
                 Case DialogResult.Yes
                     Try
-                        AutoUpdater.DownloadUpdate(args)
+                        ' True when the program must end for the update; the close then skips the
+                        ' confirmation and the backup.
+                        If AutoUpdater.DownloadUpdate(args) Then
+                            nobackup = True
+                            Application.ExitThread()
+                        End If
                     Catch ex As Exception
                         MessageBox.Show("Gagal mengunduh update: " & ex.Message, "Update", MessageBoxButtons.OK, MessageBoxIcon.Error)
                     End Try
