@@ -54,7 +54,7 @@ Public Class ApplyForm
     Private Sub TutupForm_Click(sender As Object, e As EventArgs) Handles TutupForm.Click
         'Update Sync Histroy
         MDI.FSCek()
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub ApplyBtn_Click(sender As Object, e As EventArgs) Handles ApplyBtn.Click

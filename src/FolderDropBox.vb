@@ -35,7 +35,8 @@ Public Class FolderDropBox
             ' list stays open.
             If Jumlah > 0 Then
                 MessageBox.Show("Update data Sinkron", "cek Data Sinkron", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                MDI.btnRefresh1.PerformClick()
+                ' Mono's PerformClick does nothing while this dialog disables the main window, so the panel is refreshed directly.
+                MDI.FSCek(20)
                 Me.Close()
             End If
         Catch nul As NullReferenceException

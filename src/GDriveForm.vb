@@ -43,7 +43,7 @@ Public Class GDriveForm
 
     Private Sub TutupBtn_Click(sender As Object, e As EventArgs) Handles TutupBtn.Click
 
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub aktifCHK_CheckedChanged(sender As Object, e As EventArgs) Handles aktifCHK.CheckedChanged

@@ -87,11 +87,12 @@ Public Class TerimaMutasiForm
 
         MDI.FSCek()
         MessageBox.Show("Perubahan Telah Dilakukan", "Konfirmasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        Me.Dispose()
+        ' Closed, and disposed by FormClosed: under Mono a dialog disposed without Close leaves the main window disabled.
+        Me.Close()
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub TerimaMutasiForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
