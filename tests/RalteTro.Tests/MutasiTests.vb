@@ -218,4 +218,60 @@ Public Class MutasiTests
         a.Dispose()
         Assert.Equal(13.0, Stok(2))
     End Sub
+
+    ''' <summary>The sink speaks just enough SMTP: the stand-in asks EHLO on a first connection, then sends on a second.</summary>
+    <Fact>
+    Sub SyncSettings_TestMailReachesTheSmtpServerOnThisMachine()
+        Dim sink As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        sink.Start()
+        Dim mail As New List(Of String)
+        Dim server = Threading.Tasks.Task.Run(
+            Sub()
+                Do
+                    Using c = sink.AcceptTcpClient(), r As New StreamReader(c.GetStream()), w As New StreamWriter(c.GetStream()) With {.NewLine = vbCrLf, .AutoFlush = True}
+                        w.WriteLine("220 sink")
+                        Dim line = r.ReadLine()
+                        Do While line IsNot Nothing AndAlso line <> "QUIT"
+                            If line = "DATA" Then
+                                w.WriteLine("354 go")
+                                Do
+                                    line = r.ReadLine()
+                                    mail.Add(line)
+                                Loop Until line = "."
+                            End If
+                            w.WriteLine("250 ok")
+                            line = r.ReadLine()
+                        Loop
+                        w.WriteLine("221 bye")
+                    End Using
+                Loop Until mail.Contains(".")
+            End Sub)
+        Dim host = Smtp("127.0.0.1", CStr(CType(sink.LocalEndpoint, Net.IPEndPoint).Port))
+        Dim f As New GDriveForm
+        Try
+            f.Show()
+            Assert.Contains("Sent", String.Join("|", Ui.Run(Sub() f.BtnTest.PerformClick())))
+            Assert.True(server.Wait(10000))
+            Assert.Contains("Subject: Try test Send", mail)
+            Assert.Contains("Helooo Test Text Body", mail)
+        Finally
+            f.Close()
+            Smtp(host(0), host(1))
+            sink.Stop()
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Points the stand-in at an SMTP server through the appSettings the test host has loaded (Mono's
+    ''' configuration system keeps them in one Configuration and ignores RefreshSection); returns the old host and port.
+    ''' </summary>
+    Private Shared Function Smtp(host As String, port As String) As String()
+        Dim sys = GetType(System.Configuration.ConfigurationManager).GetField("configSystem", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Dim cfg = CType(sys.GetType().GetProperty("Configuration", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(sys), System.Configuration.Configuration)
+        Dim a = cfg.AppSettings.Settings
+        Dim old = {a("SmtpHost").Value, a("SmtpPort").Value}
+        a("SmtpHost").Value = host
+        a("SmtpPort").Value = port
+        Return old
+    End Function
 End Class
