@@ -301,8 +301,6 @@ Public Class MDI
     End Sub
 
     Private Sub LogutKasirToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LogutKasirToolStripMenuItem.Click
-        ' The login closed at the last login is kept, with its user and password; a new one opens.
-        Login_Form.Dispose()
         Login_Form.ShowDialog()
     End Sub
 

@@ -219,9 +219,13 @@ Public Class AdminTests
 
     <Fact>
     Sub LogoutKasir_OpensAnEmptyLoginThatLogsInAgain()
-        ' The login the last user typed into (closed, not disposed) must not come back filled in.
-        RalteTro.My.MyProject.Forms.Login_Form.Username_text.Text = "BOS"
-        RalteTro.My.MyProject.Forms.Login_Form.Password_text.Text = "bos123"
+        ' The login the last user typed into must not come back filled in.
+        With RalteTro.My.MyProject.Forms.Login_Form
+            .Show()
+            .Username_text.Text = "BOS"
+            .Password_text.Text = "bos123"
+            .simpan_btn.PerformClick()
+        End With
         Dim filled As New List(Of String)
         Ui.Run(Sub() RalteTro.My.MyProject.Forms.MDI.LogutKasirToolStripMenuItem.PerformClick(),
                Sub(w)
