@@ -223,9 +223,9 @@ Public Class BeliForm
     End Sub
 
     Private Sub PembelianBtn_Click(sender As Object, e As EventArgs) Handles PembelianBtn.Click
-        ' Saving needs Radio1, Radio2 or RRuko checked. An empty grid does nothing and shows no
+        ' Saving needs a location radio checked. An empty grid does nothing and shows no
         ' message.
-        If Radio1.Checked = False And Radio2.Checked = False And RRuko.Checked = False Then
+        If Radio1.Checked = False And Radio2.Checked = False And Radio3.Checked = False And RRuko.Checked = False Then
             MessageBox.Show("pilih dulu lokasi stok barangnya", "Konfirmasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             If DGV.RowCount > 0 Then
@@ -260,13 +260,15 @@ Public Class BeliForm
         Transaksi.FBiayaKirim = 0
         Transaksi.FTagihanNota = 0
         Transaksi.FPotongan = 0
-        ' Here RRuko maps to 3. If no radio matches, lokasi keeps its last value.
+        ' Same mapping as AddItem: Radio3 is 3 and RRuko is 4.
         If Radio1.Checked Then
             lokasi = 1
         ElseIf Radio2.Checked Then
             lokasi = 2
-        ElseIf RRuko.Checked Then
+        ElseIf Radio3.Checked Then
             lokasi = 3
+        ElseIf RRuko.Checked Then
+            lokasi = 4
         End If
         Transaksi.Lokasi = lokasi
 

@@ -287,7 +287,8 @@ Public Class JualClass
         Dim koljumlah As Decimal
         koljumlah = Nothing
         strsql = String.Format("select max(koljumlah)+1 from nota where kodetransaksi={0}", jenistran)
-        koljumlah = MySqlHelper.ExecuteScalar(MySqlKoneksi, strsql)
+        Dim maxkol As Object = MySqlHelper.ExecuteScalar(MySqlKoneksi, strsql)
+        If Not IsDBNull(maxkol) Then koljumlah = maxkol
         Dim Cmd As New MySqlCommand
         Cmd.CommandText = "INSERT INTO nota SET kunci=@kunci,Customer=@customer, 
         Keterangan=@keterangan,UserId=@userid, status=0,kodetransaksi=@kodetransaksi,NoPeriode=@noperiode,
@@ -333,7 +334,8 @@ Public Class JualClass
         Dim strsql As String
         koljumlah = Nothing
         strsql = "select max(koljumlah)+1 from nota where kodetransaksi=5"
-        koljumlah = MySqlHelper.ExecuteScalar(MySqlKoneksi, strsql)
+        Dim maxkol As Object = MySqlHelper.ExecuteScalar(MySqlKoneksi, strsql)
+        If Not IsDBNull(maxkol) Then koljumlah = maxkol
         Dim Cmd As New MySqlCommand
         Cmd.CommandText = "INSERT INTO nota SET kunci=@kunci,Customer=@customer, 
         Keterangan=@keterangan,UserId=@userid, status=0,kodetransaksi=@kodetransaksi,NoPeriode=@noperiode,
@@ -364,8 +366,9 @@ Public Class JualClass
     End Sub
 
     ''' <summary>
-    ''' Books a repack line as incoming stock at Lokasi with cost 0, since hargap is never set. The
-    ''' three statements run without a transaction.
+    ''' Books a repack line at Lokasi with cost 0, since hargap is never set: incoming stock, or
+    ''' outgoing for a negative qty (the item taken out). The three statements run without a
+    ''' transaction.
     ''' </summary>
     Public Sub Repackdetail()
         Dim hargap As Decimal
@@ -389,10 +392,16 @@ Public Class JualClass
         MySqlHelper.ExecuteNonQuery(MySqlKoneksi, Cmd.CommandText, param)
         kartustok.FNoReferensi = KunciTran
         kartustok.FKodeBrg = Kodebrg
-        kartustok.FMasuk = qty
         kartustok.FHargaPokok = hargap
 
-        kartustok.InsertMasuk(Lokasi_cl)
+        If qty < 0 Then
+            kartustok.FMasuk = 0
+            kartustok.FKeluar = -qty
+            kartustok.InsertKeluar(Lokasi_cl)
+        Else
+            kartustok.FMasuk = qty
+            kartustok.InsertMasuk(Lokasi_cl)
+        End If
 
         Dim strupdatebrg As String
         ' Stock is incremented here, not set from the card balance.
