@@ -66,6 +66,7 @@ Public Class BeliForm
                 P1Txt.Text = MasterBrg.FHargajual1
                 DiskonTxt.Text = MasterBrg.FDiskon1
                 HargabeliTxt.Text = MasterBrg.FHargaBeli
+                SatuanTXT.Text = MasterBrg.FSatuan
             Else
                 MessageBox.Show("Kode Barang Tidak DiTemukan Gunakan [F3]", "Kode Barang Tidak ada", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 KodeBarangTXT.Text = ""
@@ -130,7 +131,7 @@ Public Class BeliForm
         row = DGV.Rows.Count + 1
         kodebrg = KodeBarangTXT.Text
         namabrg = NamaBarangTXT.Text
-        satuan = MasterBrg.FSatuan
+        satuan = SatuanTXT.Text
         qty = QtyTxt.DoubleValue
         harga = HargabeliTxt.Text
         potongan = 0
@@ -370,6 +371,7 @@ Public Class BeliForm
                     NamaBarangTXT.Text = MasterBrg.FNamaBarang & "," & MasterBrg.FKelompok
                     StokTXT.Text = MasterBrg.FStok
                     HargabeliTxt.Text = MasterBrg.FHargaBeli
+                    SatuanTXT.Text = MasterBrg.FSatuan
                 Else
                     MessageBox.Show("Kode Barang Tidak DiTemukan Gunakan [F3]", "Kode Barang Tidak ada", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     barangkosong()
