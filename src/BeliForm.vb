@@ -66,6 +66,7 @@ Public Class BeliForm
                 P1Txt.Text = MasterBrg.FHargajual1
                 DiskonTxt.Text = MasterBrg.FDiskon1
                 HargabeliTxt.Text = MasterBrg.FHargaBeli
+                SatuanTXT.Text = MasterBrg.FSatuan
             Else
                 MessageBox.Show("Kode Barang Tidak DiTemukan Gunakan [F3]", "Kode Barang Tidak ada", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 KodeBarangTXT.Text = ""
@@ -130,7 +131,7 @@ Public Class BeliForm
         row = DGV.Rows.Count + 1
         kodebrg = KodeBarangTXT.Text
         namabrg = NamaBarangTXT.Text
-        satuan = MasterBrg.FSatuan
+        satuan = SatuanTXT.Text
         qty = QtyTxt.DoubleValue
         harga = HargabeliTxt.Text
         potongan = 0
@@ -223,9 +224,9 @@ Public Class BeliForm
     End Sub
 
     Private Sub PembelianBtn_Click(sender As Object, e As EventArgs) Handles PembelianBtn.Click
-        ' Saving needs Radio1, Radio2 or RRuko checked. An empty grid does nothing and shows no
+        ' Saving needs a location radio checked. An empty grid does nothing and shows no
         ' message.
-        If Radio1.Checked = False And Radio2.Checked = False And RRuko.Checked = False Then
+        If Radio1.Checked = False And Radio2.Checked = False And Radio3.Checked = False And RRuko.Checked = False Then
             MessageBox.Show("pilih dulu lokasi stok barangnya", "Konfirmasi", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
             If DGV.RowCount > 0 Then
@@ -260,13 +261,15 @@ Public Class BeliForm
         Transaksi.FBiayaKirim = 0
         Transaksi.FTagihanNota = 0
         Transaksi.FPotongan = 0
-        ' Here RRuko maps to 3. If no radio matches, lokasi keeps its last value.
+        ' Same mapping as AddItem: Radio3 is 3 and RRuko is 4.
         If Radio1.Checked Then
             lokasi = 1
         ElseIf Radio2.Checked Then
             lokasi = 2
-        ElseIf RRuko.Checked Then
+        ElseIf Radio3.Checked Then
             lokasi = 3
+        ElseIf RRuko.Checked Then
+            lokasi = 4
         End If
         Transaksi.Lokasi = lokasi
 
@@ -368,6 +371,7 @@ Public Class BeliForm
                     NamaBarangTXT.Text = MasterBrg.FNamaBarang & "," & MasterBrg.FKelompok
                     StokTXT.Text = MasterBrg.FStok
                     HargabeliTxt.Text = MasterBrg.FHargaBeli
+                    SatuanTXT.Text = MasterBrg.FSatuan
                 Else
                     MessageBox.Show("Kode Barang Tidak DiTemukan Gunakan [F3]", "Kode Barang Tidak ada", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                     barangkosong()
