@@ -146,6 +146,7 @@ Public Class AdminTests
             RalteTro.My.MySettings.Default.backup = folder
             Dim f As New BackupRestoreFrm
             f.Show()
+            f.OpenFileDialog1.InitialDirectory = folder
             Dim said = Ui.Run(Sub() f.BtnBackup.PerformClick())
             Assert.Contains(said, Function(s) s.StartsWith("Backup Berhasil"))
             Dim file = Directory.GetFiles(folder, "*.sql").Single()
@@ -172,6 +173,9 @@ Public Class AdminTests
         Try
             Dim f As New EksporXLSForm
             f.Show()
+            ' Mono's file dialogs open on ~/Desktop, and warn in a box of their own where it is missing.
+            f.SaveFileDialog1.InitialDirectory = folder
+            f.OpenFileDialog1.InitialDirectory = folder
             WaitFor(Function() f.BW1.IsBusy)
             f.KelompokCombo.Text = "I9TXLS"
             GetType(Control).GetMethod("OnValidated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.KelompokCombo, {EventArgs.Empty})

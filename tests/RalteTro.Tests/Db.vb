@@ -36,5 +36,8 @@ End Module
 Public MustInherit Class DbTest
     Sub New()
         Db.Ready()
+        ' The program's classes keep their connections open; one test process opens more of them
+        ' than a pool holds, so each test starts on a fresh pool.
+        MySqlConnection.ClearAllPools()
     End Sub
 End Class
