@@ -104,7 +104,6 @@ Public Class MasterBrgView
             .LocalReport.DataSources.Add(New ReportDataSource("DataSet1", dS.Tables("pembelian")))
             .DocumentMapCollapsed = True
             .SetDisplayMode(DisplayMode.PrintLayout)
-            .RefreshReport()
         End With
     End Sub
 
