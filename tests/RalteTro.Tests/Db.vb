@@ -39,5 +39,7 @@ Public MustInherit Class DbTest
         ' The program's classes keep their connections open; one test process opens more of them
         ' than a pool holds, so each test starts on a fresh pool.
         MySqlConnection.ClearAllPools()
+        ' The program prints through the Temp folder beside itself, which is the test host's folder here.
+        IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Temp"))
     End Sub
 End Class

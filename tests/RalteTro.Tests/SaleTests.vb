@@ -11,7 +11,6 @@ Public Class SaleTests
                  delete from detailnota where kodebrg in ('SALEA','SALEB')")
         Db.Exec("insert into masterbrg (kodebrg,namabrg,kelompok,satuan,stok1,hargabeli,hargajual,hargajualp1,hargajualp2,hargajualp4,diskon1) values
                  ('SALEA','Sabun Uji','SABUN','PCS',50,3000,4000,4500,4300,5000,10),('SALEB','Teh Uji','MINUMAN','BTL',30,2500,3200,3600,3400,4000,0)")
-        IO.Directory.CreateDirectory(IO.Path.Combine(Application.StartupPath, "Temp"))
     End Sub
 
     Shared Sub Key(c As Control, k As Keys)

@@ -299,9 +299,7 @@ Public Class StokTests
         Assert.EndsWith("Barcode_Kecil.rdlc", f.ReportViewer1.LocalReport.ReportPath)
         Assert.Equal("1500.00", CDec(ReportRows(f.ReportViewer1).Rows(0)("hargajual")).ToString("0.00", Globalization.CultureInfo.InvariantCulture))
         f.jmlcetak.Value = 2
-        ' The test host is the started program here: its folder gets the Temp folder that the build makes beside
-        ' RalteTro.exe, and the report is read from the test's output folder.
-        Directory.CreateDirectory(Path.Combine(Application.StartupPath, "Temp"))
+        ' The report is read from the test's output folder.
         f.ReportViewer1.LocalReport.ReportPath = f.ReportViewer1.LocalReport.ReportPath.Replace(Application.StartupPath, AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c))
         Dim said = Ui.Run(Sub() f.Button1.PerformClick())
         f.Close()
