@@ -7,7 +7,7 @@ Public Class CariBarang
 
     Private Sub TutupBtn_Click(sender As Object, e As EventArgs) Handles TutupBtn.Click
         If MessageBox.Show("Tutup Form Pencarian", "Konfirmasi Tutup Form", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-            Me.Dispose()
+            Me.Close()
         End If
     End Sub
 

@@ -3,6 +3,7 @@ Public Class CariMutasiGudang
 
     Private Sub TutupBtn_Click(sender As Object, e As EventArgs) Handles TutupBtn.Click
         If MessageBox.Show("Tutup Form Pencarian", "Konfirmasi Tutup Form", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
+            Me.Close()
             Me.Dispose()
         End If
     End Sub

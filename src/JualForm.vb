@@ -380,7 +380,7 @@ Public Class JualForm
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
-        Me.Dispose()
+        Me.Close()
     End Sub
 
     Private Sub JumlahNotaTxt_TextChanged(sender As Object, e As EventArgs) Handles JumlahNotaTxt.TextChanged

@@ -1,4 +1,4 @@
-Imports MySql.Data.MySqlClient
+﻿Imports MySql.Data.MySqlClient
 Public Class KartuStok2
     Dim idLokasi As Integer
     Dim Mdata As Mysql_class
@@ -83,9 +83,8 @@ Public Class KartuStok2
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        If MessageBox.Show("Tutup Form", "Konfirmsi", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-            Me.Dispose()
-        End If
+        ' FormClosing asks for the confirmation and disposes.
+        Me.Close()
     End Sub
 
     Private Sub KartuStokForm_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing

@@ -8,7 +8,7 @@ Public Class MDI
     ''' <summary>
     ''' When True, closing skips the confirmation and the automatic backup.
     ''' </summary>
-    Private nobackup As Boolean
+    Friend nobackup As Boolean
     Public IDTOKo As String
     Public MasterBrg As BarangClass
     Private PeriodeKasir As PeriodeKasirClass
@@ -105,7 +105,7 @@ Public Class MDI
         CariBarang.Show(Me)
     End Sub
 
-    Private Sub TextBox1_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub TextBox1_KeyDown(sender As Object, e As KeyEventArgs) Handles TextBox1.KeyDown
         If e.KeyCode = Keys.Enter Then
             DGFilter.Focus()
 
@@ -248,7 +248,7 @@ Public Class MDI
     End Sub
 
     Private Sub MDI_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        ' When True (set only by the update check), the app exits with no prompt and no BackupAll.
+        ' When True (set by the update check and the server window's restart), the app exits with no prompt and no BackupAll.
         If nobackup = True Then
             Splash_form.Dispose()
             Application.ExitThread()

@@ -34,6 +34,7 @@ Public Class PeriodeForm
     End Sub
 
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -17,10 +17,12 @@ Public Class Server_Form
         My.Settings.password = PasswordTxt.Text
         My.Settings.Save()
         MessageBox.Show("Setting Server Telah Disimpan, Aplikasi Akan Dimulai Ulang", "Setting Server", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        MDI.nobackup = True
         Application.Restart()
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 End Class

@@ -211,6 +211,14 @@ Public Class AdminTests
     End Sub
 
     <Fact>
+    Sub ServerWindow_BatalLeavesTheWindowUnderItEnabled()
+        Dim main As New Form
+        main.Show()
+        Assert.True(Ui.ClosedAndUnderEnabled(main, Sub() RalteTro.My.MyProject.Forms.Server_Form.ShowDialog(), Function(w) TryCast(w, Server_Form)?.Button1))
+        main.Dispose()
+    End Sub
+
+    <Fact>
     Sub UpdateCheckWithoutUrl_SaysSoAndTheProgramGoesOn()
         Dim m As New MDI
         Dim said = Ui.Run(Sub() m.ToolStripButton3.PerformClick())

@@ -230,6 +230,20 @@ Public Class BeliTests
         Assert.Equal("1/50", CStr(Db.Scalar("select group_concat(stok1 order by kodebrg separator '/') from masterbrg where kodebrg like 'TB6-%'")))
     End Sub
 
+    ' The purchase screen's F3 search and repack's two searches close by Tutup and leave the screen under them taking input.
+    <Fact>
+    Sub SearchesClosedByTutup_LeaveTheScreenUnderThemEnabled()
+        Dim b As New BeliForm
+        b.Show()
+        Assert.True(Ui.ClosedAndUnderEnabled(b, Sub() Key(b, Keys.F3), Function(w) TryCast(w, CariBarang1)?.TutupBtn))
+        b.Dispose()
+        Dim r = RalteTro.My.MyProject.Forms.RepackForm1
+        r.Show()
+        Assert.True(Ui.ClosedAndUnderEnabled(r, Sub() Key(r.kodeKurangTxt, Keys.F3), Function(w) TryCast(w, CariKurang)?.TutupBtn))
+        Assert.True(Ui.ClosedAndUnderEnabled(r, Sub() Key(r.kodeTambahTxt, Keys.F3), Function(w) TryCast(w, cariTambah)?.TutupBtn))
+        r.Dispose()
+    End Sub
+
     <Fact>
     Sub DoubleClickOnTitle_LoadsTheStockRevisionFileIntoTheGrid()
         Dim file = Path.Combine(StartPath(), "stok_perlu_revisi.csv")

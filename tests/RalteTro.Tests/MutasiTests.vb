@@ -110,6 +110,7 @@ Public Class MutasiTests
     Sub TransferBetweenWarehouses_MovesStockFromSourceToDestination()
         Dim f As New MutasiGudangFrm
         f.Show()
+        Assert.True(Ui.ClosedAndUnderEnabled(f, Sub() Tekan(f, Keys.F3), Function(w) TryCast(w, CariMutasiGudang)?.TutupBtn))
         f.asalCombo.Text = "Gudang|stok3"
         f.tujuanCombo.Text = "Ruko|stok4"
         f.KodeBarangTXT.Text = Kode

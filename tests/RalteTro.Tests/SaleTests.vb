@@ -145,6 +145,22 @@ Public Class SaleTests
         j.Dispose()
     End Sub
 
+    ' The F3 item search, the sales screen and the period dialog's Batal close by their own buttons and
+    ' leave the window under them taking input.
+    <Fact>
+    Sub SalesDialogsClosedByTheirButtons_LeaveTheWindowUnderThemEnabled()
+        Dim j = Sale()
+        Assert.True(Ui.ClosedAndUnderEnabled(j, Sub() Key(j, Keys.F3), Function(w) TryCast(w, CariBarang)?.TutupBtn))
+        j.Dispose()
+        Dim main As New Form
+        main.Show()
+        Forms.JualForm.PeriodeBtn.Text = "77"
+        Forms.JualForm.UserPeriodeBtn.Text = "KASIR1"
+        Assert.True(Ui.ClosedAndUnderEnabled(main, Sub() Forms.JualForm.ShowDialog(), Function(w) TryCast(w, JualForm)?.Button4))
+        Assert.True(Ui.ClosedAndUnderEnabled(main, Sub() Forms.PeriodeForm.ShowDialog(), Function(w) TryCast(w, PeriodeForm)?.Button6))
+        main.Dispose()
+    End Sub
+
     <Fact>
     Sub PrintersAreSavedAndTestPrinted()
         Dim f = Forms.PrinterForm

@@ -253,6 +253,15 @@ Public Class StokTests
         Assert.Equal(6.0, Db.Scalar("select stok1 from masterbrg where kodebrg='I7-CEK'"))
     End Sub
 
+    ' From the menu, Tutup asks once and closes, leaving the window under it taking input.
+    <Fact>
+    Sub CekStok_TutupLeavesTheWindowUnderItEnabled()
+        Dim main As New Form
+        main.Show()
+        Assert.True(Ui.ClosedAndUnderEnabled(main, Sub() RalteTro.My.MyProject.Forms.MDI.CekStokToolStripMenuItem.PerformClick(), Function(w) TryCast(w, KartuStok2)?.Button1))
+        main.Dispose()
+    End Sub
+
     <Fact>
     Sub CekSelisihStok_ListsItemsWhoseStockDiffersFromTheLastSaldo()
         Item("I7-SAMA", 0)
