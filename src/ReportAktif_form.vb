@@ -37,13 +37,12 @@ Public Class ReportAktif_form
             TotalJual.DecimalValue = 0
         End Try
 
+        JAwal.DecimalValue = awalkas
         Try
-            JAwal.DecimalValue = awalkas
             TotalKeluar.DecimalValue = CDec(MySqlHelper.ExecuteScalar(Mdata.MySqlKoneksi, "select sum(jumlah) from pengeluarankasir where noperiode=@noper", New MySqlParameter("@noper", NoPer)))
         Catch ex As Exception
-            ' The same NULL case for payouts also zeroes JAwal, while awalkas keeps its value.
+            ' The same NULL case for payouts shows 0 payouts.
             TotalKeluar.DecimalValue = 0
-            JAwal.DecimalValue = 0
         End Try
         ' Uses the awalkas field, not the JAwal box; e.g. 500,000 + 1,200,000 - 150,000 =
         ' 1,550,000.
@@ -150,6 +149,8 @@ Public Class ReportAktif_form
         Dim tot As Integer = 0
 
         For i As Integer = 0 To DTmaster.Rows.Count - 1
+            ' An open period with no notes is one row without a note (kunci NULL): no line.
+            If IsDBNull(DTmaster(i)("kunci")) Then Continue For
             With JualForm.DGV
 
                 kunci = DTmaster(i)("kunci")

@@ -175,6 +175,28 @@ Public Class SaleTests
         RalteTro.My.MySettings.Default.printerkecil = "PDF"
     End Sub
 
+    ' Kas Per Aktif of the open period, with no sale and no payout yet: the opening cash shows, and Cetak
+    ' prints the slip without note lines. Other open periods are held back meanwhile.
+    <Fact>
+    Sub ActivePeriodWithoutSalesOrPayouts_ShowsItsOpeningCashAndPrints()
+        Db.Exec("update periodekasir set status='HOLD14' where status='OPEN'; delete from periodekasir where noperiode=9014;
+                 insert into periodekasir (noperiode,userid,jumlahawalkas) values (9014,'KASIR1',500000)")
+        Try
+            Dim r As New ReportAktif_form With {.Text = "Cetak Aktif"}
+            r.Show()
+            Assert.Equal(500000D, r.JAwal.DecimalValue)
+            Assert.Equal(500000D, r.TotalSaldo.DecimalValue)
+            r.Button1.PerformClick()
+            r.Close()
+            Dim slip = Receipt("No. Periode  :9014")
+            Dim rule = New String("-"c, 32) & vbCrLf
+            Assert.Contains("Total" & vbCrLf & rule & rule & "       Jumlah Nota  :          0" & vbCrLf & "       JumlahAwalkas:    500,000", slip)
+            Assert.Contains("Total        :    500,000", slip)
+        Finally
+            Db.Exec("delete from periodekasir where noperiode=9014; update periodekasir set status='OPEN' where status='HOLD14'")
+        End Try
+    End Sub
+
     ' Rules: retail lines take the item discount and are cut to a multiple of 10; a grid discount
     ' cascades on the rest; a returned line goes back to stock only when exchanged (kenapaRetur 0);
     ' sale keys count up from 1.10000.<store>.
