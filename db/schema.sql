@@ -43,9 +43,10 @@ CREATE TABLE masterbrg (
 ) ENGINE=InnoDB;
 
 -- One stock ledger per location (stok1..stok4); ApplyForm inserts all twelve columns in this order.
+-- tgl keeps microseconds: the newest row by tgl is the balance, also between the lines of one note.
 CREATE TABLE kartustok1 (
   Id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  tgl DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
+  tgl DATETIME(6) NOT NULL DEFAULT CURRENT_TIMESTAMP(6),
   kodebrg VARCHAR(30) NOT NULL DEFAULT '',
   noreferensi VARCHAR(100) NOT NULL DEFAULT '',
   masuk DOUBLE NOT NULL DEFAULT 0,

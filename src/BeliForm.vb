@@ -320,6 +320,7 @@ Public Class BeliForm
 
     Private Sub HapusItem_Click(sender As Object, e As EventArgs) Handles HapusItem.Click
         DGVHelperRemove(DGV)
+        hitungTotal()
     End Sub
 
 

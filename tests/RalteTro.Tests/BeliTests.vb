@@ -105,6 +105,31 @@ Public Class BeliTests
         Assert.Equal("6/11000", CStr(Db.Scalar("select concat(stok1,'/',hargabeli) from masterbrg where kodebrg='TB6-B'")))
     End Sub
 
+    ' Hapus recalculates the note total. One item on several lines of a purchase, and of a return, books
+    ' each line on the balance that the line before it left.
+    <Fact>
+    Sub HapusRecalculatesTheTotal_AnItemOnSeveralLinesBooksEachOnTheLastBalance()
+        Dim f As New BeliForm
+        f.Show()
+        Dim kunci = f.NomerNotaTxt.Text
+        For Each line In {"TB6-B 2", "TB6-B 1", "TB6-B 1", "TB6-A 1"}
+            AddLine(f, line.Split(" "c)(0), "10000", line.Split(" "c)(1))
+        Next
+        f.DGV.ClearSelection()
+        f.DGV.Rows(3).Selected = True
+        f.HapusItem.PerformClick()
+        RunYes(Sub() f.PembelianBtn.PerformClick())
+        f.Dispose()
+        Assert.Equal(40000D, CDec(Db.Scalar($"select total from nota where kunci='{kunci}'")))
+        Assert.Equal("2,3,4", CStr(Db.Scalar($"select group_concat(saldo order by id) from kartustok1 where noreferensi='{kunci}'")))
+
+        Dim r As New BeliForm With {.Text = "Retur Pembelian"}
+        Dim retur = Saved(r, {"TB6-B", "10000", "1"}, {"TB6-B", "10000", "1"}, {"TB6-B", "10000", "1"})
+        r.Dispose()
+        Assert.Equal("3,2,1", CStr(Db.Scalar($"select group_concat(saldo order by id) from kartustok1 where noreferensi='{retur}'")))
+        Assert.Equal(1.0, Db.Scalar("select stok1 from masterbrg where kodebrg='TB6-B'"))
+    End Sub
+
     <Fact>
     Sub LocationRadios_BookTheNoteToTheirOwnStock_GudangThreeRukoFour()
         Dim gudang As New BeliForm
