@@ -209,7 +209,7 @@ CREATE TABLE pds_error (
 ) ENGINE=InnoDB;
 
 -- The rows a fresh store needs.
-INSERT INTO company (id, nama, alamat, telp, sync_data) VALUES (1, 'Toko RalteTro', 'Jl. Contoh No. 1', '0812-0000-0001', '1');
+INSERT INTO company (id, nama, alamat, telp, sync_data) VALUES (1, 'Toko RalteTro', 'Jl. Contoh No. 1', '0812-0000-0001', '1 2 3');
 INSERT INTO stok_alias (stok, alias) VALUES ('stok1', 'Toko'), ('stok2', 'Rumah'), ('stok3', 'Gudang'), ('stok4', 'Ruko');
 INSERT INTO folder_drive (idTujuan, Folder, path) VALUES
   (1, 'Mutasi', '/var/tmp/raltetro-sync/Mutasi'),

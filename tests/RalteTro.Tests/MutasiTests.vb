@@ -59,7 +59,8 @@ Public Class MutasiTests
         Return CStr(Db.Scalar("select path from folder_drive where " & where))
     End Function
 
-    ''' <summary>Store 1 sends 2 from location 1 and 3 from location 3 to store 2.</summary>
+    ''' <summary>Store 1 (seeded locations 1 2 3) sends 2 from location 1 and 3 from location 3 to store 2,
+    ''' and the grid is cleared without an error box.</summary>
     Private Shared Function KirimMutasi() As String
         Dim f As New MutasiForm
         f.Show()
@@ -68,42 +69,31 @@ Public Class MutasiTests
         f.KodeBarangTXT.Text = Kode
         Tekan(f.KodeBarangTXT, Keys.Enter)
         f.DGStok(0, 0).Value = 2
-        f.DGStok(1, 0).Value = 3
+        f.DGStok(2, 0).Value = 3
         Tekan(f.QtyTxt, Keys.Enter)
-        Ya(Sub() f.PembelianBtn.PerformClick())
+        Assert.DoesNotContain(Ya(Sub() f.PembelianBtn.PerformClick()), Function(s) s.Contains("out of range"))
         f.Dispose()
         Return kunci
     End Function
 
     <Fact>
     Sub TransferToStore_SavesNoteDeductsEachSourceLocationAndExportsFile()
-        Db.Exec("update company set sync_data='1 3'")
-        Try
-            Dim kunci = KirimMutasi()
-            Assert.Equal(4, CInt(Db.Scalar("select kodetransaksi from nota where kunci='" & kunci & "'")))
-            Assert.Equal("2 3 ", CStr(Db.Scalar("select s_value from detailnota where kunci='" & kunci & "'")))
-            Assert.Equal(8.0, Stok(1))
-            Assert.Equal(4.0, Stok(3))
-            Assert.Equal(3.0, CDbl(Db.Scalar("select keluar from kartustok3 where noreferensi='" & kunci & "'")))
-            Assert.True(File.Exists(Path.Combine(Folder("Folder='Mutasi'"), "2mutasi_" & kunci & ".xml")))
-        Finally
-            Db.Exec("update company set sync_data='1'")
-        End Try
+        Dim kunci = KirimMutasi()
+        Assert.Equal(4, CInt(Db.Scalar("select kodetransaksi from nota where kunci='" & kunci & "'")))
+        Assert.Equal("2 0 3 ", CStr(Db.Scalar("select s_value from detailnota where kunci='" & kunci & "'")))
+        Assert.Equal({8.0, 4.0, 4.0}, {Stok(1), Stok(2), Stok(3)})
+        Assert.Equal(3.0, CDbl(Db.Scalar("select keluar from kartustok3 where noreferensi='" & kunci & "'")))
+        Assert.True(File.Exists(Path.Combine(Folder("Folder='Mutasi'"), "2mutasi_" & kunci & ".xml")))
     End Sub
 
     <Fact>
     Sub TransferHistory_ListsTheKind4NotesWithTheirLines()
-        Db.Exec("update company set sync_data='1 3'")
-        Try
-            Dim kunci = KirimMutasi()
-            Dim f As New InfoMutasiForm
-            f.Show()
-            Dim baris = CType(f.DGV.DataSource, DataTable).Select("kunci='" & kunci & "'")
-            Assert.Equal(Kode, CStr(baris.Single()("kodebrg")))
-            f.Dispose()
-        Finally
-            Db.Exec("update company set sync_data='1'")
-        End Try
+        Dim kunci = KirimMutasi()
+        Dim f As New InfoMutasiForm
+        f.Show()
+        Dim baris = CType(f.DGV.DataSource, DataTable).Select("kunci='" & kunci & "'")
+        Assert.Equal(Kode, CStr(baris.Single()("kodebrg")))
+        f.Dispose()
     End Sub
 
     <Fact>
@@ -131,7 +121,6 @@ Public Class MutasiTests
     ''' </summary>
     <Fact>
     Sub ReceivedTransfer_RegisteredListedAppliedOnce_ThenOpensReadOnly()
-        Db.Exec("update company set sync_data='1 3'")
         Dim kunci = KirimMutasi()
         Dim nama = "2mutasi_" & kunci & ".xml"
         Db.Exec("update company set sync_data='1', id=2")
@@ -171,7 +160,7 @@ Public Class MutasiTests
             Assert.Equal(kunci, dibuka.NomerNotaTxt.Text)
             Assert.False(dibuka.PembelianBtn.Enabled)
         Finally
-            Db.Exec("update company set id=1")
+            Db.Exec("update company set id=1, sync_data='1 2 3'")
         End Try
     End Sub
 

@@ -331,7 +331,7 @@ Public Class StokTests
         f.UpdateStokBtn.PerformClick()
         f.StokTxt.Text = "7"
         Ui.Run(Sub() f.SaveUpdateBtn.PerformClick())
-        f.ComboStok.SelectedIndex = 1
+        f.ComboStok.SelectedIndex = 3
         Ui.Run(Sub() f.SaveUpdateBtn.PerformClick())
         f.Dispose()
 
@@ -341,9 +341,9 @@ Public Class StokTests
         Assert.Equal({"SALDOAWAL 0 0 0", "PENYESUAIAN - BOS 6 0 10", "PENYESUAIAN - BOS 0 3 7"},
                      dt.Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray)))
         Assert.Equal(7.0, Db.Scalar("select stok1 from masterbrg where kodebrg='I7-ADJ'"))
-        ' Location 2 is not in company.sync_data, so nothing is booked there.
-        Assert.Equal(0.0, Db.Scalar("select stok2 from masterbrg where kodebrg='I7-ADJ'"))
-        Assert.Equal(0L, Db.Scalar("select count(*) from kartustok2 where kodebrg='I7-ADJ'"))
+        ' Location 4 is not in company.sync_data, so nothing is booked there.
+        Assert.Equal(0.0, Db.Scalar("select stok4 from masterbrg where kodebrg='I7-ADJ'"))
+        Assert.Equal(0L, Db.Scalar("select count(*) from kartustok4 where kodebrg='I7-ADJ'"))
     End Sub
 
     <Fact>
