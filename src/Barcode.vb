@@ -138,7 +138,11 @@ Public Class Barcode
         End If
 
         Dim printDoc As New PrintDocument()
-        printDoc.PrinterSettings.PrinterName = My.Settings.printerbarcode
+        Try
+            printDoc.PrinterSettings.PrinterName = My.Settings.printerbarcode
+        Catch ex As NullReferenceException
+            ' Mono throws for a name that no installed printer has; the name is kept, so IsValid below is false.
+        End Try
         printDoc.DefaultPageSettings.Landscape = False
         ' IsValid is false when no installed printer has the configured name.
         If Not printDoc.PrinterSettings.IsValid Then

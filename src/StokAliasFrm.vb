@@ -13,7 +13,8 @@ Public Class StokAliasFrm
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         For Each row As DataGridViewRow In DataGridView1.Rows
-            If row.IsNewRow Then Continue For
+            ' A row without a code is skipped like the empty new row.
+            If row.IsNewRow OrElse String.IsNullOrWhiteSpace(CStr(row.Cells(0).Value)) Then Continue For
             MySqlHelper.ExecuteNonQuery(varConString, "insert into stok_alias (stok,alias) values (@stok,@alias) on duplicate key update alias=@alias",
                                         New MySqlParameter("stok", CStr(row.Cells(0).Value)), New MySqlParameter("alias", CStr(row.Cells(1).Value)))
         Next

@@ -310,6 +310,11 @@ Public Class StokTests
         f.jmlcetak.Value = 2
         ' The report is read from the test's output folder.
         f.ReportViewer1.LocalReport.ReportPath = f.ReportViewer1.LocalReport.ReportPath.Replace(Application.StartupPath, AppDomain.CurrentDomain.BaseDirectory.TrimEnd("/"c))
+        ' A barcode printer name that is not installed gets the code's own message, and nothing prints.
+        RalteTro.My.MySettings.Default.printerbarcode = "I7 TIDAK ADA"
+        Dim unknown = Ui.Run(Sub() f.Button1.PerformClick())
+        RalteTro.My.MySettings.Default.printerbarcode = "PDF"
+        Assert.Contains(": Can't find printer ""I7 TIDAK ADA"".", unknown)
         Dim said = Ui.Run(Sub() f.Button1.PerformClick())
         f.Close()
 
@@ -360,10 +365,12 @@ Public Class StokTests
         Dim row = f.DataGridView1.Rows.Cast(Of DataGridViewRow).Single(Function(r) CStr(r.Cells(0).Value) = "stok4")
         Assert.Equal(before, row.Cells(1).Value)
         row.Cells(1).Value = "I7 Lokasi"
+        f.DataGridView1.Rows.Add(Nothing, "I7 Tanpa Kode")
         Try
             Dim said = Ui.Run(Sub() f.Button2.PerformClick())
             Assert.Contains(said, Function(s) s.StartsWith("Simpan"))
             Assert.Equal("I7 Lokasi", Db.Scalar("select alias from stok_alias where stok='stok4'"))
+            Assert.Equal(0L, Db.Scalar("select count(*) from stok_alias where alias='I7 Tanpa Kode'"))
         Finally
             Db.Exec($"update stok_alias set alias='{before}' where stok='stok4'")
         End Try
