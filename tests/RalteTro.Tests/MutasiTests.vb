@@ -100,9 +100,9 @@ Public Class MutasiTests
     Sub TransferBetweenWarehouses_MovesStockFromSourceToDestination()
         Dim f As New MutasiGudangFrm
         f.Show()
-        Assert.True(Ui.ClosedAndUnderEnabled(f, Sub() Tekan(f, Keys.F3), Function(w) TryCast(w, CariMutasiGudang)?.TutupBtn))
         f.asalCombo.Text = "Gudang|stok3"
         f.tujuanCombo.Text = "Ruko|stok4"
+        Assert.True(Ui.ClosedAndUnderEnabled(f, Sub() Tekan(f.KodeBarangTXT, Keys.Enter), Function(w) TryCast(w, CariMutasiGudang)?.TutupBtn))
         f.KodeBarangTXT.Text = Kode
         Tekan(f.KodeBarangTXT, Keys.Enter)
         f.QtyTxt.Text = "2"

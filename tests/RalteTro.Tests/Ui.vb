@@ -36,15 +36,18 @@ Module Ui
 
     ''' <summary>
     ''' Opens a dialog over a window as the program does, presses the button that closes it (the
-    ''' closeButton of the dialog that opens) and answers Yes; tells whether the window under it takes
-    ''' input again (under Mono a dialog that disposes itself in its handler leaves it disabled).
+    ''' closeButton of the dialog that opens) and answers Yes; tells whether the dialog opened and the window
+    ''' under it takes input again (under Mono a dialog that disposes itself in its handler leaves it disabled).
     ''' </summary>
     Function ClosedAndUnderEnabled(under As Form, open As Action, closeButton As Func(Of Form, Button)) As Boolean
+        Dim pressed = False
         Run(open,
             Sub(w)
                 Dim b = closeButton(w)
-                If b IsNot Nothing Then w.BeginInvoke(New MethodInvoker(AddressOf b.PerformClick))
+                If b Is Nothing Then Return
+                pressed = True
+                w.BeginInvoke(New MethodInvoker(AddressOf b.PerformClick))
             End Sub, DialogResult.Yes)
-        Return under.Enabled
+        Return pressed AndAlso under.Enabled
     End Function
 End Module
