@@ -1,4 +1,4 @@
-﻿Imports MySql.Data.MySqlClient
+Imports MySql.Data.MySqlClient
 Public Class KartuStok2
     Dim idLokasi As Integer
     Dim Mdata As Mysql_class
