@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Cashier period: payouts (PengeluaranForm) and closing the till (TutupPeriodeForm → TutupKasirForm).
 ''' Periods are opened through PeriodeKasirClass and sales saved through JualClass, as the program does;
@@ -38,34 +36,6 @@ Public Class KasirTests
                                     New MySqlParameter("@p", period), New MySqlParameter("@j", jumlah))
     End Sub
 
-    ' Like Ui.Run, but answers Yes to the program's Yes/No questions.
-    Private Function RunYes(action As Action, Optional onForm As Action(Of Form) = Nothing) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim handled As New HashSet(Of Form)
-        Dim before As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form))
-        Dim t As New Timer With {.Interval = 50}
-        AddHandler t.Tick,
-            Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                    If f.GetType().Name = "MessageBoxForm" Then
-                        If Not handled.Add(f) Then Continue For
-                        Dim text = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                        seen.Add(f.Text & ": " & CStr(text?.GetValue(f)))
-                        f.DialogResult = DialogResult.Yes
-                    ElseIf onForm IsNot Nothing AndAlso f.Visible AndAlso Not before.Contains(f) AndAlso handled.Add(f) Then
-                        onForm(f)
-                    End If
-                Next
-            End Sub
-        t.Start()
-        Try
-            action()
-        Finally
-            t.Stop()
-        End Try
-        Return seen
-    End Function
-
     Public Sub Dispose() Implements IDisposable.Dispose
         Db.Exec("Delete From pengeluarankasir Where keterangan Like 'KT5 %'")
         ' The next sale key is read from the newest kind-1 note, so these must not stay behind.
@@ -90,7 +60,7 @@ Public Class KasirTests
         f.Button1.PerformClick()
         Assert.Equal(2, f.DGV.Rows.Count)
 
-        Dim said = RunYes(Sub() f.Button6.PerformClick())
+        Dim said = Ui.Run(Sub() f.Button6.PerformClick(), answer:=DialogResult.Yes)
         Assert.Contains(said, Function(s) s.Contains("Pengeluaran Sudah Tersimpan"))
         Assert.Equal(0, f.DGV.Rows.Count)
         Assert.Equal(30000D, CDec(Db.Scalar($"Select Sum(jumlah) From pengeluarankasir Where keterangan Like 'KT5 %' And noperiode={CInt(period)}")))
@@ -118,7 +88,7 @@ Public Class KasirTests
 
         f.PasswordTxt.Text = "kasir1"
         Dim expected, selisih As Decimal
-        said = RunYes(Sub() f.simpan_btn.PerformClick(),
+        said = Ui.Run(Sub() f.simpan_btn.PerformClick(),
                       Sub(k)
                           Dim t = DirectCast(k, TutupKasirForm)
                           expected = CDec(t.SeharusnyaTxt.Text)
@@ -126,7 +96,7 @@ Public Class KasirTests
                           selisih = CDec(t.Selisih.Text)
                           ' Clicked after this tick returns, so the timer can answer the question it asks.
                           t.BeginInvoke(New Action(Sub() t.simpan_btn.PerformClick()))
-                      End Sub)
+                      End Sub, DialogResult.Yes)
         Assert.Equal(265000D, expected)
         Assert.Equal(5000D, selisih)
         Assert.Contains(said, Function(s) s.Contains("Telah Ditutup"))
