@@ -40,7 +40,7 @@ Public Class AksesBos_Form
             result = Reflection.Assembly.GetEntryAssembly().CreateInstance(objectName)
 
         Catch ex As Exception
-            result = Nothing
+            Throw
 
         End Try
 
