@@ -147,7 +147,7 @@ Public Class ApplyForm
                     ' ApplyBtn_Click.
                     BackgroundWorker1.ReportProgress((nomor / AngkaLooping) * 100)
                 Next
-            ElseIf Microsoft.VisualBasic.Left(XmlData.TableName, 9) = "kartustok" Then
+            ElseIf LCase(Microsoft.VisualBasic.Left(XmlData.TableName, 9)) = "kartustok" Then
                 For nomor As Integer = 0 To AngkaLooping - 1
                     ' Columns are read by position, so the XML column order must match the target
                     ' table order, which ends with a constant 1.
@@ -200,9 +200,10 @@ Public Class ApplyForm
             End If
 
         Catch ex As Exception
-            ' CancelAsync only sets CancellationPending. RunWorkerCompleted still runs and marks
-            ' the package as applied.
+            ' CancelAsync only sets CancellationPending. e.Cancel tells RunWorkerCompleted not to
+            ' mark the package as applied.
             BackgroundWorker1.CancelAsync()
+            e.Cancel = True
             MessageBox.Show("Update Tidak Dapat Di Lanjutkan Karena" & ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -216,6 +217,11 @@ Public Class ApplyForm
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            MessageBox.Show("Update Tidak Dapat Di Lanjutkan Karena" & e.Error.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End If
+        If e.Cancelled Then Return
         MessageBox.Show("Data Sudah Di Update dengan Data Yang Terbaru", "Konfirmasi", MessageBoxButtons.OK,
                         MessageBoxIcon.Information)
         MasterBrg.ExecSQL(String.Format("Update sync_newdata SET Status='APPLY' Where filename='{0}'", MySql.Data.MySqlClient.MySqlHelper.EscapeString(Me.Text)))
