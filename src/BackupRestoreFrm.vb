@@ -27,14 +27,17 @@ Public Class BackupRestoreFrm
             constr = $"Server={Server};Database={Database};uid={User};pwd={Password};Port=3306;charset=utf8;convertzerodatetime=true"
             Dim dbcon As New MySqlConnection
             dbcon.ConnectionString = constr
-            dbcon.Open()
-            Dim cmd As New MySqlCommand
-            cmd.Connection = dbcon
-            Dim back As New MySqlBackup(cmd)
-            ' Runs the chosen file's statements on the open connection.
-            back.ImportFromFile(namaFile)
-            dbcon.Close()
-            Me.Cursor = Cursors.Default
+            Try
+                dbcon.Open()
+                Dim cmd As New MySqlCommand
+                cmd.Connection = dbcon
+                Dim back As New MySqlBackup(cmd)
+                ' Runs the chosen file's statements on the open connection.
+                back.ImportFromFile(namaFile)
+            Finally
+                dbcon.Close()
+                Me.Cursor = Cursors.Default
+            End Try
             MessageBox.Show("Database Telah Berhasil Di Restore", "Restore Berhasil", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
 
