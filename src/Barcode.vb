@@ -124,9 +124,10 @@ Public Class Barcode
 
     End Sub
     Private Sub PrintPage(sender As Object, ev As PrintPageEventArgs)
-        Dim pageImage As New Imaging.Metafile(m_streams(m_currentPageIndex))
+        Using pageImage As New Imaging.Metafile(m_streams(m_currentPageIndex))
 
-        ev.Graphics.DrawImage(pageImage, ev.PageBounds)
+            ev.Graphics.DrawImage(pageImage, ev.PageBounds)
+        End Using
         m_currentPageIndex += 1
         ' One EMF stream per page; printing stops after the last rendered stream.
         ev.HasMorePages = (m_currentPageIndex < m_streams.Count)
@@ -166,6 +167,9 @@ Public Class Barcode
             ' PrintPage advances this index, so it must be reset before every print job.
             m_currentPageIndex = 0
             Print()
+            For Each stream As IO.Stream In m_streams
+                stream.Close()
+            Next
 
         Next
 
