@@ -71,7 +71,7 @@ Public Class CariBarang1
     ''' default form instance.
     ''' </summary>
     Private Sub DGV_KeyDown(sender As Object, e As KeyEventArgs) Handles DGV.KeyDown
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso DGV.CurrentRow IsNot Nothing Then
 
 
             If Application.OpenForms().OfType(Of InputBarangForm).Any Then
@@ -79,6 +79,7 @@ Public Class CariBarang1
                     .UpdateTxt.Text = DGV.Rows(DGV.CurrentRow.Index).Cells(0).Value
                 End With
                 Me.Dispose()
+                Exit Sub
             End If
 
             If Application.OpenForms().OfType(Of BeliForm).Any Then
