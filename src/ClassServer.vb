@@ -28,13 +28,16 @@ Public Class ClassServer
         Dim dr As MySqlDataReader = MySqlHelper.ExecuteReader(MySqlKoneksi, "Select server,user,pass,port,db from sync_server")
         ' The result of Read is not checked. An empty sync_server table or a NULL column makes the
         ' Item reads below throw.
-        dr.Read()
-        Server(0) = dr.Item("server")
-        Server(1) = dr.Item("user")
-        Server(2) = dr.Item("pass")
-        Server(3) = dr.Item("port")
-        Server(4) = dr.Item("db")
-        dr.Close()
+        Try
+            dr.Read()
+            Server(0) = dr.Item("server")
+            Server(1) = dr.Item("user")
+            Server(2) = dr.Item("pass")
+            Server(3) = dr.Item("port")
+            Server(4) = dr.Item("db")
+        Finally
+            dr.Close()
+        End Try
     End Sub
     Public Function ConnectServer() As Boolean
         ReadLocal()
