@@ -16,8 +16,9 @@ Public Class Class_USer
         OpenKoneksi()
         Try
             Ambildata()
+            Ierror = False
         Catch ex As Exception
-
+            Ierror = True
         End Try
 
     End Sub
