@@ -73,12 +73,16 @@ Public Class EksporXLSForm
         Total = masterbrg.MBTable.Rows.Count
         If MessageBox.Show(String.Format("Anda Akan Meng-Ekspor Sejumlah {0} Data Ke Excel", Total), "Ekspor Data", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             Dim ds As New DataSet2
-            SaveFileDialog1.ShowDialog()
-            FileName = SaveFileDialog1.FileName
+            If SaveFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                FileName = SaveFileDialog1.FileName
+            Else
+                FileName = ""
+            End If
 
             ' A cancelled dialog leaves FileName empty, and nothing is exported.
             If FileName.Length > 0 Then
                 Me.Cursor = Cursors.WaitCursor
+                KelompokCombo.Enabled = False
                 BWExpor.RunWorkerAsync(Total)
             End If
 
@@ -90,85 +94,89 @@ Public Class EksporXLSForm
         Dim StartP As String = StartPath()
 
         Dim xlApp As New Microsoft.Office.Interop.Excel.Application
-        Dim xlWorkbook As Microsoft.Office.Interop.Excel.Workbook
-        xlWorkbook = xlApp.Workbooks.Open(ImporFile)
-        Dim xlWorksheet As Microsoft.Office.Interop.Excel.Worksheet = xlWorkbook.Worksheets(1)
+        Try
+            Dim xlWorkbook As Microsoft.Office.Interop.Excel.Workbook
+            xlWorkbook = xlApp.Workbooks.Open(ImporFile)
+            Dim xlWorksheet As Microsoft.Office.Interop.Excel.Worksheet = xlWorkbook.Worksheets(1)
 
 
-        Dim xlRowCount As Integer = 1
-        Dim xlColCount As Integer = 1
-        Dim xlkolom As Integer = 1
-        Dim nilaiKONV As String
+            Dim xlRowCount As Integer = 1
+            Dim xlColCount As Integer = 1
+            Dim xlkolom As Integer = 1
+            Dim nilaiKONV As String
 
-        ' Pass one only counts rows. It stops at the first row whose column A is not a text value,
-        ' so xlRowCount ends on that row. With data in rows 2 to 11, it ends at 12, giving 10 data
-        ' rows.
-        Do
-            xlRowCount = xlRowCount + 1
+            ' Pass one only counts rows. It stops at the first row whose column A is not a text value,
+            ' so xlRowCount ends on that row. With data in rows 2 to 11, it ends at 12, giving 10 data
+            ' rows.
+            Do
+                xlRowCount = xlRowCount + 1
 
-            Dim dataKONV As Microsoft.Office.Interop.Excel.Range
-            dataKONV = xlWorksheet.Cells(xlRowCount, 1)
+                Dim dataKONV As Microsoft.Office.Interop.Excel.Range
+                dataKONV = xlWorksheet.Cells(xlRowCount, 1)
 
-            ' A cell holding a number returns a Double, so TryCast gives Nothing, which compares
-            ' equal to "". Codes must therefore be stored as text, as the export writes them.
-            nilaiKONV = TryCast(dataKONV.Value(), String)
+                ' A cell holding a number returns a Double, so TryCast gives Nothing, which compares
+                ' equal to "". Codes must therefore be stored as text, as the export writes them.
+                nilaiKONV = TryCast(dataKONV.Value(), String)
 
-            If nilaiKONV = "" Then
-                Exit Do
-            End If
-        Loop
+                If nilaiKONV = "" Then
+                    Exit Do
+                End If
+            Loop
 
-        ' Pass two walks the same rows from row 2. Each row updates the masterbrg record whose
-        ' kodebrg matches column A.
-        Do While True
-            xlColCount = xlColCount + 1
-            Dim dataKONV As Microsoft.Office.Interop.Excel.Range = xlWorksheet.Cells(xlColCount, 1)
-            Dim dataKelom As Microsoft.Office.Interop.Excel.Range = xlWorksheet.Cells(xlColCount, 4)
-            Dim dataBeli As Microsoft.Office.Interop.Excel.Range = xlWorksheet.Cells(xlColCount, 5)
-            Dim dataPlist As Microsoft.Office.Interop.Excel.Range = xlWorksheet.Cells(xlColCount, 7)
-            Dim dataJual1 As Microsoft.Office.Interop.Excel.Range = xlWorksheet.Cells(xlColCount, 9)
-            Dim dataJual2 As Microsoft.Office.Interop.Excel.Range = xlWorksheet.Cells(xlColCount, 11)
-            Dim dataJual3 As Microsoft.Office.Interop.Excel.Range = xlWorksheet.Cells(xlColCount, 13)
-
-
-            nilaiKONV = TryCast(dataKONV.Value(), String)
-            If nilaiKONV = "" Then
-                Exit Do
-            End If
+            ' Pass two walks the same rows from row 2. Each row updates the masterbrg record whose
+            ' kodebrg matches column A.
+            Do While True
+                xlColCount = xlColCount + 1
+                Dim dataKONV As Microsoft.Office.Interop.Excel.Range = xlWorksheet.Cells(xlColCount, 1)
+                Dim dataKelom As Microsoft.Office.Interop.Excel.Range = xlWorksheet.Cells(xlColCount, 4)
+                Dim dataBeli As Microsoft.Office.Interop.Excel.Range = xlWorksheet.Cells(xlColCount, 5)
+                Dim dataPlist As Microsoft.Office.Interop.Excel.Range = xlWorksheet.Cells(xlColCount, 7)
+                Dim dataJual1 As Microsoft.Office.Interop.Excel.Range = xlWorksheet.Cells(xlColCount, 9)
+                Dim dataJual2 As Microsoft.Office.Interop.Excel.Range = xlWorksheet.Cells(xlColCount, 11)
+                Dim dataJual3 As Microsoft.Office.Interop.Excel.Range = xlWorksheet.Cells(xlColCount, 13)
 
 
-            ' Columns are read by position from the export layout: 4 PriceList to pricelist, 5
-            ' HargaBeli to hargabeli, 7 HargaJual1 to hargajualp1, 9 HargaJual2 to hargajualp2, 11
-            ' HargaJual3 to hargajual, and 13 HargaJual4 to hargajualp4. Int drops any fraction,
-            ' so 1500.75 is stored as 1500.
-            Dim exporQ As String = Con1.UpdateSQL(String.Format("hargabeli='{0}',pricelist='{1}',hargajual='{2}',hargajualp1='{3}',hargajualp2='{4}',
-                                    hargajualp4='{5}'", Int(dataBeli.Value()), Int(dataKelom.Value()), Int(dataJual2.Value()), Int(dataPlist.Value()),
-                                                  Int(dataJual1.Value()), Int(dataJual3.Value())), "masterbrg", String.Format("kodebrg='{0}'", MySqlHelper.EscapeString(nilaiKONV)))
-
-            Dim sqlQ2 As New MySqlCommand
-            sqlQ2.CommandText = exporQ
-            sqlQ2.Connection = Con1.MySqlKoneksi
+                nilaiKONV = TryCast(dataKONV.Value(), String)
+                If nilaiKONV = "" Then
+                    Exit Do
+                End If
 
 
-            sqlQ2.Prepare()
-            sqlQ2.ExecuteNonQuery()
-            ' Percent is rows done over the row count from pass one. At row 7 of the example, that
-            ' is 6 / 10 * 100 = 60, and the label shows 6.
-            BWImpor.ReportProgress((xlColCount - 1) / (xlRowCount - 2) * 100, xlColCount - 1)
-        Loop
+                ' Columns are read by position from the export layout: 4 PriceList to pricelist, 5
+                ' HargaBeli to hargabeli, 7 HargaJual1 to hargajualp1, 9 HargaJual2 to hargajualp2, 11
+                ' HargaJual3 to hargajual, and 13 HargaJual4 to hargajualp4. Int drops any fraction,
+                ' so 1500.75 is stored as 1500.
+                Dim exporQ As String = Con1.UpdateSQL(String.Format("hargabeli='{0}',pricelist='{1}',hargajual='{2}',hargajualp1='{3}',hargajualp2='{4}',
+                                        hargajualp4='{5}'", Int(dataBeli.Value()), Int(dataKelom.Value()), Int(dataJual2.Value()), Int(dataPlist.Value()),
+                                                      Int(dataJual1.Value()), Int(dataJual3.Value())), "masterbrg", String.Format("kodebrg='{0}'", MySqlHelper.EscapeString(nilaiKONV)))
 
-        ' Writes back to the workbook that was imported.
-        xlWorkbook.Save()
-        xlWorkbook.Saved = True
-        xlApp.Quit()
+                Dim sqlQ2 As New MySqlCommand
+                sqlQ2.CommandText = exporQ
+                sqlQ2.Connection = Con1.MySqlKoneksi
+
+
+                sqlQ2.Prepare()
+                sqlQ2.ExecuteNonQuery()
+                ' Percent is rows done over the row count from pass one. At row 7 of the example, that
+                ' is 6 / 10 * 100 = 60, and the label shows 6.
+                BWImpor.ReportProgress((xlColCount - 1) / (xlRowCount - 2) * 100, xlColCount - 1)
+            Loop
+
+            ' Writes back to the workbook that was imported.
+            xlWorkbook.Save()
+            xlWorkbook.Saved = True
+        Finally
+            xlApp.Quit()
+        End Try
     End Sub
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         BWImpor.WorkerReportsProgress = True
         BWImpor.WorkerSupportsCancellation = True
-        OpenFileDialog1.ShowDialog()
-
-        Dim importfile = OpenFileDialog1.FileName
+        Dim importfile As String = ""
+        If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            importfile = OpenFileDialog1.FileName
+        End If
         ' A cancelled dialog leaves the name empty, and no import starts.
         If importfile <> "" Then
             BWImpor.RunWorkerAsync(importfile)
@@ -220,62 +228,68 @@ Public Class EksporXLSForm
 
 
         Dim ExcelObj As New Microsoft.Office.Interop.Excel.Application
-        Dim Bookobj As Microsoft.Office.Interop.Excel.Workbook = ExcelObj.Workbooks.Add
-        Dim Sheetobj As Microsoft.Office.Interop.Excel.Worksheet
-        Sheetobj = Bookobj.ActiveSheet
+        Try
+            Dim Bookobj As Microsoft.Office.Interop.Excel.Workbook = ExcelObj.Workbooks.Add
+            Dim Sheetobj As Microsoft.Office.Interop.Excel.Worksheet
+            Sheetobj = Bookobj.ActiveSheet
 
 
-        Dim dt As DataTable = DS.Tables(0)
-        Dim colIndex As Integer = 0
-        Dim RowIndex As Integer = 0
+            Dim dt As DataTable = DS.Tables(0)
+            Dim colIndex As Integer = 0
+            Dim RowIndex As Integer = 0
 
-        For Each dc As DataColumn In dt.Columns
-            colIndex = colIndex + 1
-            ExcelObj.Cells(1, colIndex) = dc.ColumnName
-        Next
-
-        For Each dr As DataRow In dt.Rows
-            RowIndex = RowIndex + 1
-            colIndex = 0
             For Each dc As DataColumn In dt.Columns
                 colIndex = colIndex + 1
-                If colIndex = 1 Then
-                    ' A leading apostrophe makes Excel keep the code as text, so leading zeros
-                    ' survive and the import can read it as a String.
-                    ExcelObj.Cells(RowIndex + 1, colIndex) = "'" & dr(dc.ColumnName)
-                Else
-                    ExcelObj.Cells(RowIndex + 1, colIndex) = dr(dc.ColumnName)
-                End If
-
+                ExcelObj.Cells(1, colIndex) = dc.ColumnName
             Next
-            ' Example: the 25th of 200 rows reports 13 percent, since 12.5 rounds to even under
-            ' Convert.ToInt32.
-            BWExpor.ReportProgress(Convert.ToInt32(RowIndex / dt.Rows.Count * 100), RowIndex)
-        Next
 
-        Sheetobj.Columns.AutoFit()
+            For Each dr As DataRow In dt.Rows
+                RowIndex = RowIndex + 1
+                colIndex = 0
+                For Each dc As DataColumn In dt.Columns
+                    colIndex = colIndex + 1
+                    If colIndex = 1 Then
+                        ' A leading apostrophe makes Excel keep the code as text, so leading zeros
+                        ' survive and the import can read it as a String.
+                        ExcelObj.Cells(RowIndex + 1, colIndex) = "'" & dr(dc.ColumnName)
+                    Else
+                        ExcelObj.Cells(RowIndex + 1, colIndex) = dr(dc.ColumnName)
+                    End If
+
+                Next
+                ' Example: the 25th of 200 rows reports 13 percent, since 12.5 rounds to even under
+                ' Convert.ToInt32.
+                BWExpor.ReportProgress(Convert.ToInt32(RowIndex / dt.Rows.Count * 100), RowIndex)
+            Next
+
+            Sheetobj.Columns.AutoFit()
 
 
-        Dim williwrite As String = Filename
-        Dim cannotwrite As Boolean = False
-        Try
-            Dim yeswrite As System.IO.FileStream = System.IO.File.OpenWrite(williwrite)
-            yeswrite.Close()
-        Catch ex As Exception
-            cannotwrite = False
+            Dim williwrite As String = Filename
+            Dim cannotwrite As Boolean = False
+            Try
+                Dim yeswrite As System.IO.FileStream = System.IO.File.OpenWrite(williwrite)
+                yeswrite.Close()
+            Catch ex As Exception
+                cannotwrite = False
+            End Try
+            ' The old file is removed first so SaveAs finds no existing file to ask about.
+            If System.IO.File.Exists(williwrite) Then
+                System.IO.File.Delete(williwrite)
+            End If
+
+            Bookobj.SaveAs(williwrite)
+
+            ' Excel is left open and visible for the user to edit the exported sheet.
+            ExcelObj.Workbooks.Open(williwrite)
+            ExcelObj.Visible = True
+
+            Exit Sub
+        Catch
+            ExcelObj.DisplayAlerts = False
+            ExcelObj.Quit()
+            Throw
         End Try
-        ' The old file is removed first so SaveAs finds no existing file to ask about.
-        If System.IO.File.Exists(williwrite) Then
-            System.IO.File.Delete(williwrite)
-        End If
-
-        Bookobj.SaveAs(williwrite)
-
-        ' Excel is left open and visible for the user to edit the exported sheet.
-        ExcelObj.Workbooks.Open(williwrite)
-        ExcelObj.Visible = True
-
-        Exit Sub
 
 
     End Sub
@@ -286,7 +300,14 @@ Public Class EksporXLSForm
 
     Private Sub BWExpor_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BWExpor.RunWorkerCompleted
         Cursor = Cursors.Default
-        MessageBox.Show(String.Format("Data Sudah Di Ekspor di {0}", FileName), "Ekspor Data", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        KelompokCombo.Enabled = True
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(e.Error.Message, "Ekspor Data", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        ElseIf DataGridView1.Columns.Count = 0 Or DataGridView1.Rows.Count = 0 Then
+            MessageBox.Show("Tidak Ada Data Yang Di Ekspor", "Ekspor Data", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+        Else
+            MessageBox.Show(String.Format("Data Sudah Di Ekspor di {0}", FileName), "Ekspor Data", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
         ProgressBar1.Value = 0
 
     End Sub
@@ -310,7 +331,11 @@ Public Class EksporXLSForm
 
     Private Sub BWImpor_RunWorkerCompleted(sender As Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BWImpor.RunWorkerCompleted
         ProgressBar1.Value = 0
-        MessageBox.Show("Impor Data Telah Berhasil DiLakukan", "Konfirmasi Impor", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        If e.Error IsNot Nothing Then
+            MessageBox.Show(e.Error.Message, "Konfirmasi Impor", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Else
+            MessageBox.Show("Impor Data Telah Berhasil DiLakukan", "Konfirmasi Impor", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
     End Sub
 
     Private Sub KelompokCombo_TextChanged(sender As Object, e As EventArgs) Handles KelompokCombo.TextChanged

@@ -10,6 +10,7 @@ Namespace Microsoft.Office.Interop.Excel
     Public Class Application
         Public ReadOnly Property Workbooks As Workbooks
         Public Property Visible As Boolean
+        Public Property DisplayAlerts As Boolean = True
 
         Public Sub New()
             Workbooks = New Workbooks(Me)
