@@ -12,8 +12,8 @@ Public Class FolderDropBox
         id = up.Company.idToko
         ' Pattern is store id, "mutasi", then the entered number anywhere after, searched in all
         ' subfolders; id 5 and "123" give "5mutasi*123*.xml".
-        Files = d.GetFiles(String.Format("{0}mutasi*", id) & TextBox1.Text & "*.xml", System.IO.SearchOption.AllDirectories)
         Try
+            Files = d.GetFiles(String.Format("{0}mutasi*", id) & TextBox1.Text & "*.xml", System.IO.SearchOption.AllDirectories)
             DataGridView1.Rows.Clear()
             For Each f As System.IO.FileInfo In Files
                 TargetFile = ""
@@ -42,6 +42,7 @@ Public Class FolderDropBox
         Catch nul As NullReferenceException
             MsgBox("Null")
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "cek Data Sinkron", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
         up.CloseKoneksi()
         up.Dispose()
