@@ -70,13 +70,16 @@ Module GlobalFunction
         Dim myconn As New MySqlConnection
         myconn.ConnectionString = varConString
         myconn.Open()
-        Dim myCmd As New MySqlCommand
-        myCmd.Connection = myconn
-        'We're using MySqlBackup.Net library here for running the backup.
-        Dim mb As New MySqlBackup(myCmd)
-        'Save it as file.
-        mb.ExportToFile(backupFileName)
-        myconn.Close()
+        Try
+            Dim myCmd As New MySqlCommand
+            myCmd.Connection = myconn
+            'We're using MySqlBackup.Net library here for running the backup.
+            Dim mb As New MySqlBackup(myCmd)
+            'Save it as file.
+            mb.ExportToFile(backupFileName)
+        Finally
+            myconn.Close()
+        End Try
         MessageBox.Show("Database Telah Berhasil Di Backup", "Backup Berhasil", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
