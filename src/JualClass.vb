@@ -302,7 +302,7 @@ Public Class JualClass
         If intval > 0 Then
             ' A replacement key is always of kind 2, whatever jenistran is.
             KunciTran = KunciTransaksi(2)
-            strsql = String.Format("select max(koljumlah)+1 from nota where kodetransaksi={0}", jenistran)
+            strsql = String.Format("select ifnull(max(koljumlah)+1,0) from nota where kodetransaksi={0}", jenistran)
             koljumlah = MySqlHelper.ExecuteScalar(MySqlKoneksi, strsql)
         End If
 
@@ -553,7 +553,7 @@ Public Class JualClass
         Try
             Dim strsql As String
             Dim koljumlah As Decimal
-            strsql = String.Format("select max(koljumlah)+1 from nota where kodetransaksi={0}", kodetransaksi)
+            strsql = String.Format("select ifnull(max(koljumlah)+1,0) from nota where kodetransaksi={0}", kodetransaksi)
             koljumlah = MySqlHelper.ExecuteScalar(MySqlKoneksi, strsql)
             Dim Cmd As New MySqlCommand
             Cmd.CommandText = "INSERT INTO nota " & _
@@ -565,7 +565,7 @@ Public Class JualClass
             If intval > 0 Then
                 ' A replacement key is always of kind 1.
                 KunciTran = KunciTransaksi(1)
-                strsql = String.Format("select max(koljumlah)+1 from nota where kodetransaksi={0}", kodetransaksi)
+                strsql = String.Format("select ifnull(max(koljumlah)+1,0) from nota where kodetransaksi={0}", kodetransaksi)
                 koljumlah = MySqlHelper.ExecuteScalar(MySqlKoneksi, strsql)
             End If
             Cmd.Parameters.AddWithValue("@kunci", KunciTran)
