@@ -97,13 +97,12 @@ Public Class JualForm
             Dim subtot As Decimal
             subtot = 0
             For i = 0 To DGV.Rows.Count - 1
-                ' Column 9 holds each line's rounded total. TotalTxt gets only the bare subtotal
-                ' here; delivery and deduction come back only when HitungBayar runs on their
-                ' TextChanged.
+                ' Column 9 holds each line's rounded total. HitungBayar below adds delivery and
+                ' subtracts the deduction to give TotalTxt.
                 subtot = subtot + CurrToNum(DGV.Rows(i).Cells(9).Value)
             Next
             JumlahNotaTxt.Text = subtot
-            TotalTxt.Text = subtot
+            HitungBayar()
         Else
             JumlahNotaTxt.Text = 0
             TotalTxt.Text = 0
@@ -113,9 +112,9 @@ Public Class JualForm
     Sub HitungBayar()
         ' untuk mendapatkan jumlah yang harus dibayarhitungTotal()
         Dim total As Decimal
+        On Error Resume Next
         Dim pot As Decimal = PotonganTxt.Text
         Dim biaya As Decimal = BiayaKirimTxt.Text
-        On Error Resume Next
         Dim sub1 As Decimal = JumlahNotaTxt.Text
         ' Example: subtotal 50,000 + delivery 10,000 - deduction 5,000 = 55,000.
         total = (sub1 + biaya) - pot
