@@ -8,9 +8,8 @@ Public Class KartuStok2
 
     Sub ViewStok(ByVal KodeBarang As String)
         DStok.Rows.Clear()
-        ' The format holds no date specifiers, so the lower bound is always that literal, whatever
-        ' AwalDT holds.
-        Dim Awal As String = AwalDT.Value.ToString("2018-01-01 00:00")
+        ' Starting at 00:00 takes in rows from the first minute of the chosen start day.
+        Dim Awal As String = AwalDT.Value.ToString("yyyy-MM-dd 00:00")
         ' Ending at 23:59 takes in rows through the last minute of the chosen end day.
         Dim Akhir As String = AkhirDT.Value.ToString("yyyy-MM-dd 23:59")
 
@@ -60,8 +59,10 @@ Public Class KartuStok2
         ViewBarang()
         DataGridView1.DataSource = DBarang
 
-        DataGridView1.Columns(1).Width = 200
-        DataGridView1.Columns(2).Width = 150
+        If DataGridView1.Columns.Count > 2 Then
+            DataGridView1.Columns(1).Width = 200
+            DataGridView1.Columns(2).Width = 150
+        End If
 
 
         Me.Cursor = Cursors.Default
