@@ -68,7 +68,7 @@ Public Class KartuStokForm
         DataGridView1.DataSource = DBarang
         For i = 3 To 5
             DataGridView1.Columns(i).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-            DataGridView1.Columns(3).Width = 70
+            DataGridView1.Columns(i).Width = 70
         Next
         DataGridView1.Columns(1).Width = 200
         DataGridView1.Columns(2).Width = 150
@@ -129,7 +129,7 @@ Public Class KartuStokForm
         ' stok numbers.
         Dim idtoko As Integer = LokasiCombo.SelectedIndex + 1
         Dim DSaldo As New DataTable
-        If DataGridView1.SelectedRows.Count >= 0 Then
+        If DataGridView1.CurrentCell IsNot Nothing Then
 
             Dim Kodebarang As String = DataGridView1(0, DataGridView1.CurrentCell.RowIndex).Value
             Dim DKartuStok As New DataTable
@@ -137,7 +137,7 @@ Public Class KartuStokForm
             DKartuStok.Load(MySqlHelper.ExecuteReader(varConString, String.Format("select id,masuk,keluar,saldo from kartustok{0} where kodebrg=@kode order by id", idtoko), New MySqlParameter("kode", Kodebarang)))
             ' An item with no kartustok rows throws here.
             Dim Idawal As Double = DKartuStok(0)("id")
-            Dim P0 As New MySqlParameter("saldo", DKartuStok(0)("masuk") + DKartuStok(0)("keluar"))
+            Dim P0 As New MySqlParameter("saldo", DKartuStok(0)("masuk") - DKartuStok(0)("keluar"))
             MySqlHelper.ExecuteNonQuery(varConString, String.Format("update kartustok{0} set saldo=@saldo where id={1}", idtoko, Idawal), P0)
             Dim Saldo As Double = CDbl(P0.Value)
             Dim SaldoAwal As Double = 0
@@ -172,9 +172,9 @@ Public Class KartuStokForm
 
     End Sub
     ''' <summary>
-    ''' An Async Sub cannot be awaited, so callers carry on before the rows load.
+    ''' The rows are loaded before this returns, so callers can use them at once.
     ''' </summary>
-    Public Async Sub ViewBarang(Optional Kodebarang As String = "",
+    Public Sub ViewBarang(Optional Kodebarang As String = "",
                            Optional NamaBarang As String = "",
                            Optional Kelompok As String = "")
 
@@ -186,7 +186,7 @@ Public Class KartuStokForm
             ' Name matches anywhere, code and group only as a prefix.
             SQ = String.Format("{0} Where namabrg Like @nama or kodebrg Like @kode OR Kelompok Like @kelompok", SQ)
         End If
-        DBarang.Load(Await MySqlHelper.ExecuteReaderAsync(varConString, SQ,
+        DBarang.Load(MySqlHelper.ExecuteReader(varConString, SQ,
                                                           New MySqlParameter("nama", "%" & NamaBarang & "%"),
                                                           New MySqlParameter("kode", Kodebarang & "%"),
                                                           New MySqlParameter("kelompok", Kelompok & "%")))
