@@ -162,11 +162,11 @@ Public Class MasterBrgView
                 Dim idxawal As Double = dr(0)("id")
 
                 '----Saldo Awal
-                Dim SaldoP As New MySqlParameter("saldo", dr(0)("masuk") + dr(0)("keluar")) 'Saldo Awal
+                Dim SaldoP As New MySqlParameter("saldo", dr(0)("masuk") - dr(0)("keluar")) 'Saldo Awal
                 MySqlHelper.ExecuteNonQuery(varConString, String.Format("update kartustok{0} set saldo=@saldo where id={1}", lksidx, idxawal), SaldoP)
 
                 '----Saldo Berikutnya
-                Dim saldobaru As Double = 0
+                Dim saldobaru As Double = dr(0)("masuk") - dr(0)("keluar")
                 Dim saldolama As Double = 0
                 ' Row 0 was set above, so the running balance starts from the second row.
                 For s As Integer = 1 To dr.Rows.Count - 1
@@ -198,6 +198,7 @@ Public Class MasterBrgView
 
 
         ' The negative-stock list is rebuilt so items now at zero or above drop out.
+        IDtoko = lksidx
         StokMin()
         ReportViewer1.RefreshReport()
     End Sub
