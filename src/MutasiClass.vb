@@ -70,7 +70,7 @@ Public Class MutasiClass
         Dim arlokasi() As String = Split(s_lokasi)
         Dim arvalue() As String = Split(s_value)
         For x As Integer = 0 To UBound(arlokasi)
-            Dim qtyout As Double = Convert.ToDouble(Replace(arvalue(x), ",", "."))
+            Dim qtyout As Double = Convert.ToDouble(Replace(arvalue(x), ",", "."), System.Globalization.CultureInfo.InvariantCulture)
             kartustok.FNoReferensi = kunci_cl
             kartustok.FKodeBrg = kodebrg_cl
             kartustok.FMasuk = 0
