@@ -253,11 +253,10 @@ Public Class MutasiForm
         End With
         CustomerNotaTXT.Focus()
         Try
-            ' Only the first three location cells are cleared. With fewer columns the index throws
-            ' and its message is shown.
-            DGStok(0, 0).Value = 0
-            DGStok(1, 0).Value = 0
-            DGStok(2, 0).Value = 0
+            ' Every location cell is cleared.
+            For j As Integer = 0 To jumlahGudang
+                DGStok(j, 0).Value = 0
+            Next
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -334,6 +333,7 @@ Public Class MutasiForm
                 FileTmp = Application.StartupPath & "\Temp\" & Now.Ticks & ".prn"
                 System.IO.File.WriteAllText(FileTmp, TextToPrint)
                 RawPrinter.PrintRawFile(TJual.FPrinterEcer, FileTmp, False)
+                System.IO.File.Delete(FileTmp)
             Next
         Else
             TextToPrint = ""
@@ -444,16 +444,16 @@ Public Class MutasiForm
         Teks = TJual.Company.nama.ToUpper()
         Dim leng As Integer = Teks.Length
         ' This centres text in 37 columns. (37 - leng) / 2 is rounded to an integer, so 8.5
-        ' becomes 8. A line longer than 37 characters gives a negative count and throws.
-        Dim Spasi As String = New String(" ", (37 - leng) / 2)
+        ' becomes 8. A line longer than 37 characters gets no padding.
+        Dim Spasi As String = New String(" ", Math.Max(0, (37 - leng) / 2))
         TextToPrint += Spasi & Teks & vbNewLine
         Teks = TJual.Company.alamat
         leng = Teks.Length
-        Dim Spasi2 As String = New String(" ", (37 - leng) / 2)
+        Dim Spasi2 As String = New String(" ", Math.Max(0, (37 - leng) / 2))
         TextToPrint += Spasi2 & Teks & vbNewLine
         Teks = "Telp " & TJual.Company.telp
         leng = Teks.Length
-        Dim Spasi1 As String = New String(" ", (37 - leng) / 2)
+        Dim Spasi1 As String = New String(" ", Math.Max(0, (37 - leng) / 2))
         TextToPrint += Spasi1 & Teks
         TextToPrint += Chr(27) & Chr(0) & Chr(27) & Chr(120) & Chr(0) & Chr(27) & Chr(27) & Chr(0) & Chr(15) & Chr(27) & Chr(36) & Chr(32) & Chr(1) & vbNewLine
         Teks = "--------------------------------------------------------"
