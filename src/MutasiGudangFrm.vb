@@ -149,17 +149,21 @@ Public Class MutasiGudangFrm
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        CustomerNotaTXT.Text = ""
+        CustomerNotaTXT.Text = MDI.UserAktif.Text
         CustomerNotaTXT.Focus()
         KeteranganNotaTXT.Text = ""
-        ' This does not fetch a new number. CustomerNotaTXT is read-only, so after it is cleared
-        ' it stays empty until the form loads again.
+        ' This does not fetch a new number. CustomerNotaTXT is read-only, so it is set back to
+        ' the active user.
         DGV.Rows.Clear()
 
     End Sub
 
     Private Sub PembelianBtn_Click(sender As Object, e As EventArgs) Handles PembelianBtn.Click
         If DGV.RowCount > 0 Then
+            If Not (asalCombo.Text <> tujuanCombo.Text And (asalCombo.Text <> "" And tujuanCombo.Text <> "")) Then
+                MessageBox.Show("Lokasi Tujuan Harap Di Tentukan Terlebih Dahulu", "Cek Lokasi Tujuan", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                Exit Sub
+            End If
             If MessageBox.Show("Simpan Data Mutasi", "Kofirmasi Mutasi", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
                 ' MulaiTransaksi clears the grid and takes a new number, so it must run after
                 ' SimpanMutasi, which saves and prints from the grid.
@@ -266,6 +270,7 @@ Public Class MutasiGudangFrm
                 fileName = System.Windows.Forms.Application.StartupPath & "\Temp\" & Now.Ticks & ".prn"
                 File.WriteAllText(fileName, TextToPrint)
                 PR.PrintRawFile(TJual.FPrinterEcer, fileName, False)
+                File.Delete(fileName)
             Next
         Else
             TextToPrint = ""
@@ -315,6 +320,7 @@ Public Class MutasiGudangFrm
                         End With
                     Catch ex As Exception
                         MessageBox.Show("Stok Asal Tidak diTemukan", "Cek Stok Asal")
+                        KodeBarangTXT.Text = ""
 
                     End Try
                 Else
@@ -349,13 +355,13 @@ Public Class MutasiGudangFrm
         Dim StringToPrint As String = TJual.Company.nama.ToUpper
         Dim panjangteks As Integer = StringToPrint.Length
         ' This centres the text in 37 columns. Halves round to even, so a 20-character name gets 8
-        ' spaces. Text longer than 37 makes the count negative, and New String throws.
-        Dim space1 As String = New String(" ", (37 - panjangteks) / 2)
+        ' spaces. A name or address longer than 37 gets no padding.
+        Dim space1 As String = New String(" ", Math.Max(0, (37 - panjangteks) / 2))
         TextToPrint = TextToPrint & space1 & StringToPrint & vbNewLine
 
         StringToPrint = TJual.Company.alamat
         panjangteks = StringToPrint.Length
-        space1 = New String(" ", (37 - panjangteks) / 2)
+        space1 = New String(" ", Math.Max(0, (37 - panjangteks) / 2))
         TextToPrint = TextToPrint & space1 & StringToPrint & vbNewLine
 
         StringToPrint = "Telp " & TJual.Company.telp
