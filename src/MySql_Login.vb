@@ -14,7 +14,7 @@ Public Class MySql_Login
         perintah.Parameters.AddWithValue("@sandi", password)
         Baca = perintah.ExecuteReader
         Baca.Read()
-        If Baca.HasRows Then
+        If Baca IsNot Nothing AndAlso Baca.HasRows Then
             OperatorKetemu = True
         Else
             OperatorKetemu = False
@@ -36,6 +36,8 @@ Public Class MySql_Login
 
         If Baca.HasRows Then
             OperatorKetemu = True
+        Else
+            OperatorKetemu = False
         End If
 
         Baca.Close()
