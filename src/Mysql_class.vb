@@ -28,7 +28,7 @@ Public Class Mysql_class
         If Where <> "" Then
             Where = String.Format("Where {0}", Where)
         End If
-        Return String.Format("Select {0} From {1} {2} {3} {4}", Field, From, GroupBy, OrderBy, Where)
+        Return String.Format("Select {0} From {1} {4} {2} {3}", Field, From, GroupBy, OrderBy, Where)
     End Function
 
     Public Function DeleteSQL(ByVal From As String, ByVal Where As String) As String
@@ -68,6 +68,7 @@ Public Class Mysql_class
 
     Public Sub OpenKoneksi()
         Try
+            If Koneksi IsNot Nothing Then Koneksi.Dispose()
             Koneksi = New MySqlConnection(varConString)
             If Koneksi.State = ConnectionState.Closed Then Koneksi.Open()
         Catch ex As MySqlException
