@@ -22,9 +22,9 @@ Public Class OmzetCustomer
         ' run.
         DStok.Rows.Clear()
         awal = AwalDT.Value.ToString("yyyy-MM-dd")
-        ' The start date carries no time, so it begins at midnight; the end date gets 23:59 so
+        ' The start date carries no time, so it begins at midnight; the end date gets 23:59:59 so
         ' sales on the last day fall inside BETWEEN.
-        akhir = AkhirDT.Value.ToString("yyyy-MM-dd 23:59")
+        akhir = AkhirDT.Value.ToString("yyyy-MM-dd 23:59:59")
 
         Dim CMD As New MySql.Data.MySqlClient.MySqlCommand
         CMD.Connection = cls.MySqlKoneksi
