@@ -61,6 +61,7 @@ Public Class OperatorForm
   Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
     Dim Konfirm As String
     ' Column 1 holds the user ID; the cell-enter handler copies the same column into UserIdTxt.
+    If DGV.CurrentRow Is Nothing Then Exit Sub
     Konfirm = DGV.Rows(DGV.CurrentRow.Index).Cells(1).Value
     If MessageBox.Show($"Hapus User ID {Konfirm}", "Konfirmasi Hapus",
                        MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation) = DialogResult.Yes Then
