@@ -107,14 +107,16 @@ Public Class PendingForm
         Me.Dispose()
     End Sub
     Private Sub PembayaranBtn_Click(sender As Object, e As EventArgs) Handles PembayaranBtn.Click
+        If DG1.CurrentRow Is Nothing Then Exit Sub
         Dim Kunci As String = DG1.Rows(DG1.CurrentRow.Index).Cells(0).Value
         Call TampilTran(Kunci)
         Me.Close()
         Me.Dispose()
     End Sub
     Private Sub HapusItem_Click(sender As Object, e As EventArgs) Handles HapusItem.Click
+        If DG1.CurrentRow Is Nothing Then Exit Sub
         Dim Kunci As String = DG1.Rows(DG1.CurrentRow.Index).Cells(0).Value
-        If Kunci.Length > 0 = True Then
+        If Kunci.Length > 0 = True AndAlso ChkExp.Checked = False Then
             Dim Jawab As DialogResult = MessageBox.Show("Hapus Pending Transaksi", "Konfirmasi",
                                                   MessageBoxButtons.YesNo,
                                                   MessageBoxIcon.Warning)
