@@ -73,11 +73,11 @@ Public Class PengeluaranForm
             ' Row numbers start at 1 and follow the current row count.
             no = DGV.Rows.Count + 1
             DGV.Rows.Add(New String() {no, KeteranganTxt.Text, NumToCurr(JumlahAwalKasTxt.Text), PeriodeTxt.Text})
+            Kosong()
         Else
             MessageBox.Show("Jumlah Pengeluaran Kas Harus Terisi", "Perhatian", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             JumlahAwalKasTxt.Focus()
         End If
-        Kosong()
     End Sub
     Private Sub Kosong()
         KeteranganTxt.Text = ""
