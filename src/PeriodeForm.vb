@@ -13,7 +13,12 @@ Public Class PeriodeForm
             If Login.StatusKetemu = True Then
                 ' ada
                 Pkasir.FUserId = userIDTxt.Text
-                Pkasir.FJumahAwalKas = JumlahAwalKasTxt.Text
+                Dim AwalKas As Decimal
+                If Not Decimal.TryParse(JumlahAwalKasTxt.Text, AwalKas) Then
+                    MessageBox.Show("Jumlah Awal Kas Tidak Valid", "Periode Kasir", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                    Exit Sub
+                End If
+                Pkasir.FJumahAwalKas = AwalKas
                 Pkasir.MulaiPeriode()
                 MessageBox.Show($"Periode Kasir dengan User {Pkasir.FUserId}", "Periode Kasir", MessageBoxButtons.YesNo, MessageBoxIcon.Information)
                 JualForm.UserPeriodeBtn.Text = Pkasir.FUserAktif
