@@ -65,9 +65,9 @@ Public Class PeriodeKasirClass
     Private Sub BuatNo()
         Dim cmd As New MySqlCommand
 
-        cmd.CommandText = SelectSQL("Count(noperiode)", "periodekasir", "", "", "")
+        cmd.CommandText = SelectSQL("IFNULL(Max(noperiode),0)", "periodekasir", "", "", "")
         cmd.Connection = MySqlKoneksi
-        ' The next number is the count of all rows plus one, so 7 existing periods give 8.
+        ' The next number is the highest existing number plus one, so a highest of 7 gives 8.
         noperiode = cmd.ExecuteScalar + 1
         cmd.Dispose()
     End Sub
