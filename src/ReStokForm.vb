@@ -22,6 +22,8 @@ Public Class ReStokForm
             Comn.Parameters.AddWithValue("qty", .Item(4, baris).Value)
             Comn.Parameters.AddWithValue("kode", DGBeli.Item(3, baris).Value)
             Comn.ExecuteNonQuery()
+            St.CloseKoneksi()
+            St = Nothing
         End With
     End Sub
 
@@ -115,10 +117,10 @@ Public Class ReStokForm
                         Case 3
                             Await Task.Run(Sub() stokJual(X, lokasi))
                     End Select
+                    ProgressBar1.Value = X
                 Next
                 For l = 0 To 500
                 Next
-                ProgressBar1.Value += 1
             End With
             MessageBox.Show("ReStok-Berhasil")
         End If
