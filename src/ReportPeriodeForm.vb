@@ -36,11 +36,12 @@ Public Class ReportPeriodeForm
 
     Private Sub PeriodeBtn_Click(sender As Object, e As EventArgs) Handles PeriodeBtn.Click
         Me.Cursor = Cursors.WaitCursor
+        If DBarang.Columns.Count = 0 Then ViewBarang()
         DataGridView1.DataSource = DBarang
-        ' Columns 3 to 5 are the three stock columns, so DBarang must already have its columns.
+        ' Columns 3 to 5 are the three stock columns, so DBarang is loaded first if it has no columns yet.
         For Xc = 3 To 5
             DataGridView1.Columns(Xc).DefaultCellStyle().Alignment = DataGridViewContentAlignment.MiddleRight
-            DataGridView1.Columns(3).Width = 70
+            DataGridView1.Columns(Xc).Width = 70
         Next
 
         DataGridView1.Columns(1).Width = 200
