@@ -26,7 +26,9 @@ Public Class Rubah_password
         Try
             jmlRec = CInt(queCek.ExecuteScalar())
         Catch ex As Exception
-            jmlRec = 0
+            MessageBox.Show(ex.Message, "Ganti Tidak Bisa", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            queCek.Dispose()
+            Exit Sub
         End Try
 
 
