@@ -6,7 +6,7 @@ Public Class SelisihStokForm
     Private Sub LokasiStok()
         Dim DR As MySqlDataReader
         Dim DT As New DataTable
-        DR = MySqlHelper.ExecuteReader(varConString, "select concat(alias,'|',stok) dlokasi from stok_alias")
+        DR = MySqlHelper.ExecuteReader(varConString, "select concat(alias,'|',stok) dlokasi from stok_alias order by stok")
         DT.Load(DR)
         For c = 0 To DT.Rows.Count - 1
             LokasiCombo.Items.Add(DT(c)(0))
