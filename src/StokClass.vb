@@ -219,8 +219,8 @@ Public Class StokClass
 
         '=====hitung saldo stok para============
         Try
-            ' The average uses masuk_cl as last set on this instance, not the issue quantity.
-            hargapokoksaldo_cl = ((hargapokoklama * saldo_cl) + (hargapokok_cl * masuk_cl)) / (masuk_cl + saldo_cl)
+            ' An issue receives nothing, so the average is the old cost over the old balance.
+            hargapokoksaldo_cl = (hargapokoklama * saldo_cl) / saldo_cl
         Catch ex As Exception
             hargapokoksaldo_cl = hargapokok_cl
         End Try
