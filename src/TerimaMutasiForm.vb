@@ -75,7 +75,7 @@ Public Class TerimaMutasiForm
                 Mutasi.Fnamabrg = MySqlHelper.EscapeString(DGV.Rows(j).Cells(2).Value)
                 Mutasi.Fsatuan = DGV.Rows(j).Cells(3).Value
                 ' A decimal comma becomes a dot before conversion, e.g. "2,5" becomes "2.5".
-                Mutasi.Fqty = Convert.ToDouble(Replace(DGV.Rows(j).Cells(4).Value, ",", "."))
+                Mutasi.Fqty = Convert.ToDouble(Replace(DGV.Rows(j).Cells(4).Value, ",", "."), System.Globalization.CultureInfo.InvariantCulture)
                 Mutasi.SLokasi = DGV.Rows(j).Cells(5).Value
                 Mutasi.SValue = DGV.Rows(j).Cells(6).Value
                 Mutasi.InsertDetailMutasil()
