@@ -19,11 +19,11 @@ Public Class TutupKasirForm
         SeharusnyaTxt.Text = seharusnya
     End Sub
     Private Sub HitungSelisih()
-        ' If a box holds text CDec cannot read, that variable keeps its last value and Selisih is
-        ' still recalculated.
+        ' If a box is empty or holds text that cannot be read as a number, that variable is set to 0
+        ' and Selisih is still recalculated.
         On Error Resume Next
-        setoran = CDec(SetoranTxt.Text)
-        untukkas = CDec(SisaUntukKas.Text)
+        Decimal.TryParse(SetoranTxt.Text, setoran)
+        Decimal.TryParse(SisaUntukKas.Text, untukkas)
         ' Example: 2,200,000 expected minus (2,150,000 handed over + 0 kept) gives 50,000 short.
         sisa = seharusnya - (setoran + untukkas)
         Selisih.Text = sisa
