@@ -21,6 +21,7 @@ Public Class UpdateStokManual
             ' The alias order here fixes which combo index points to which stok column.
             SatuanTable.Load(MySqlHelper.ExecuteReader(ConDB, AliasMenu))
 
+            Dim PilihIdx As Integer = ComboStok.SelectedIndex
             ComboStok.Items.Clear()
 
             For Each ITEM As DataRow In SatuanTable.Rows
@@ -28,6 +29,7 @@ Public Class UpdateStokManual
             Next
             ' The company's own location is chosen until the user picks another.
             ComboStok.SelectedIndex = IdLokasi - 1
+            If PilihIdx > -1 AndAlso PilihIdx < ComboStok.Items.Count Then ComboStok.SelectedIndex = PilihIdx
             ConDB.Close()
         End Using
         ' The same table stays bound to the grid, so old rows are cleared to stop Fill from
@@ -103,16 +105,19 @@ Public Class UpdateStokManual
         GroupBox1.Visible = True
         KodebrgTxt.Text = DGV.Rows(DGV.CurrentRow.Index).Cells(0).Value
         NamaBrgTxt.Text = DGV.Rows(DGV.CurrentRow.Index).Cells(1).Value
-        ' This uses the company's idToko rather than the combo. Any id other than 1 or 2 shows
-        ' column 6.
-        If MasterBrg.Company.idToko = 1 Then
+        ' This uses the combo's location. Index 0 to 2 shows columns 4 to 6, and any other
+        ' index shows column 7.
+        If ComboStok.SelectedIndex + 1 = 1 Then
             StokTxt.Text = DGV.Rows(DGV.CurrentRow.Index).Cells(4).Value
         Else
-            If MasterBrg.Company.idToko = 2 Then
+            If ComboStok.SelectedIndex + 1 = 2 Then
                 StokTxt.Text = DGV.Rows(DGV.CurrentRow.Index).Cells(5).Value
             Else
-
-                StokTxt.Text = DGV.Rows(DGV.CurrentRow.Index).Cells(6).Value
+                If ComboStok.SelectedIndex + 1 = 3 Then
+                    StokTxt.Text = DGV.Rows(DGV.CurrentRow.Index).Cells(6).Value
+                Else
+                    StokTxt.Text = DGV.Rows(DGV.CurrentRow.Index).Cells(7).Value
+                End If
             End If
         End If
     End Sub
@@ -128,16 +133,17 @@ Public Class UpdateStokManual
         If InStr(ITEMS.ToString, IdLokasi.ToString) = 0 Then
             MsgBox("Tidak Boleh edit")
         Else
-            Dim stokda As Integer
+            Dim stokda As Double
             Dim HPP As Integer
             Dim NewStok As Double
+            Dim Posted As Boolean = False
             Using KartudanStok As New StokClass
                 Try
 
                     KartudanStok.LastStok(KodebrgTxt.Text, IdLokasi)
-                    ' The current balance is rounded before the difference is taken. For example,
-                    ' 4.6 becomes 5, and Math.Round sends 2.5 to 2.
-                    stokda = Math.Round(KartudanStok.FSaldo)
+                    ' The current balance is used as is before the difference is taken, so
+                    ' fractional stock is kept.
+                    stokda = CDbl(KartudanStok.FSaldo)
                     HPP = KartudanStok.FHargaPokok
                     NewStok = Me.StokTxt.DoubleValue
                     ' A negative quantity posts nothing to the ledger.
@@ -154,6 +160,9 @@ Public Class UpdateStokManual
                             KartudanStok.FKeluar = stokda - NewStok
                             KartudanStok.InsertKeluar(IdLokasi)
                         End If
+                        Posted = True
+                    Else
+                        MsgBox("Stok tidak boleh minus")
                     End If
 
 
@@ -161,9 +170,9 @@ Public Class UpdateStokManual
                     MsgBox(ex.Message)
                 End Try
             End Using
+            If Not Posted Then Exit Sub
             ' The column name is built from IdLokasi, so it must be 1 to 4 to match stok1 to
-            ' stok4. This update runs after the ledger block, even when that block reported an
-            ' exception.
+            ' stok4. This update runs only after the ledger block has posted its entry.
             Dim BarangUpdate As New MySqlCommand(String.Format("Update masterbrg SET stok{0}=@stokbaru Where kodebrg=@kodebrg", IdLokasi), ConUpdate.MySqlKoneksi)
             BarangUpdate.Parameters.AddWithValue("stokbaru", StokTxt.DoubleValue)
             BarangUpdate.Parameters.AddWithValue("kodebrg", KodebrgTxt.Text)
