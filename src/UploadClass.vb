@@ -73,6 +73,7 @@ Public Class UploadClass
         satuan,nobrg,hargabeli from masterbrg"
         }
         Dim da As New MySqlDataAdapter(sqlcmd)
+        UploadMaster.Rows.Clear()
         da.Fill(UploadMaster)
         ' Folder then holds the path stored for idtujuan 4; any later LihatFolder or MutasiFolder
         ' call replaces it.
@@ -89,6 +90,7 @@ Public Class UploadClass
             .CommandText = $"select kodebrg,namabrg,stok{idTo} from masterbrg"
         }
         Dim da As New MySqlDataAdapter(sqlcmd)
+        UploadStok.Reset()
         da.Fill(UploadStok)
     End Sub
 
