@@ -19,6 +19,7 @@ Public Class CariBarang1
     End Sub
 
     Private Sub CariBarang_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.KeyPreview = True
 
         MasterBrg = New BarangClass()
         MasterBrg.GrabBarang()

@@ -17,6 +17,7 @@ Public Class CariKurang
     End Sub
 
     Private Sub CariBarang_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.KeyPreview = True
         MasterBrg = New BarangClass
         MasterBrg.GrabBarang("", "", "", True)
         DGV.DataSource = MasterBrg.MBTable

@@ -15,6 +15,7 @@ Public Class CariMutasiGudang
     End Sub
 
     Private Sub CariBarang_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.KeyPreview = True
         MasterBrg = New BarangClass
         MasterBrg.GrabBarang("", "", "", True)
         Me.DGV.DataSource = MasterBrg.MBTable

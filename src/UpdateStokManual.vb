@@ -73,6 +73,7 @@ Public Class UpdateStokManual
     End Sub
 
     Private Sub CariBarang_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Me.KeyPreview = True
         Tampil()
     End Sub
 
