@@ -11,7 +11,7 @@ Public Class KartuStokForm
     Dim RecPosisi As Decimal = 0
     Private Sub LokasiStok()
         Dim DL As New DataTable
-        DL.Load(MySqlHelper.ExecuteReader(varConString, "select concat(alias,'|',stok) dlokasi from stok_alias"))
+        DL.Load(MySqlHelper.ExecuteReader(varConString, "select concat(alias,'|',stok) dlokasi from stok_alias order by stok"))
         For i = 0 To DL.Rows.Count - 1
             LokasiCombo.Items.Add(DL(i)(0))
         Next

@@ -11,7 +11,7 @@ Public Class MasterBrgView
     Private Sub LokasiStok()
         Dim dt As New DataTable
         ' Each combo item is the text "alias|stok" from one row of stok_alias.
-        dt.Load(MySqlHelper.ExecuteReader(varConString, "select concat(alias,'|',stok) dlokasi from stok_alias"))
+        dt.Load(MySqlHelper.ExecuteReader(varConString, "select concat(alias,'|',stok) dlokasi from stok_alias order by stok"))
 
         For i As Integer = 0 To dt.Rows.Count - 1
             LokasiCombo.Items.Add(dt(i)(0))

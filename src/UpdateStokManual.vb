@@ -14,7 +14,7 @@ Public Class UpdateStokManual
             Dim ITEMS As String = profile.Item(0)
 
 
-            Dim AliasMenu As String = "Select alias From stok_alias"
+            Dim AliasMenu As String = "Select alias From stok_alias order by stok"
 
             Dim AliasItems As List(Of String) = New List(Of String)()
             Dim SatuanTable As DataTable = New DataTable()
