@@ -51,9 +51,14 @@ Public Class SaleTests
     <Fact>
     Sub PayingSavesNoteLinesStockAndCardAndPrintsTheSlip()
         Items()
-        Dim j = Sale("SALEA", 2, "SALEB", 3)
+        ' Delivery and deduction typed before the last item stay in the total.
+        Dim j = Sale("SALEA", 2)
         j.BiayaKirimTxt.Text = "2000"
         j.PotonganTxt.Text = "1000"
+        j.KodeBarangTXT.Text = "SALEB"
+        SaleTests.Key(j.KodeBarangTXT, Keys.Enter)
+        j.QtyTxt.DoubleValue = 3
+        SaleTests.Key(j.QtyTxt, Keys.Enter)
         Dim key = j.NomerNotaTxt.Text
         Assert.Equal(22000D, j.TotalTxt.DecimalValue)
         Pay(j, "50000")

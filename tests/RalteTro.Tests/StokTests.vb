@@ -204,9 +204,13 @@ Public Class StokTests
         Card("I7-MIN1", 5, 0, 0, 8, 10, 0)
         Item("I7-MIN2", -9)
         Card("I7-MIN2", 0, 2)
+        ' A card of one row, going out, keeps its balance.
+        Item("I7-MIN3", -9)
+        Card("I7-MIN3")
+        Db.Exec("update kartustok1 set keluar=3 where kodebrg='I7-MIN3'")
         Dim f As New MasterBrgView With {.Text = "Stok Minus"}
         f.Show()
-        Assert.Equal(2, ReportRows(f.ReportViewer1).Select("kodebrg like 'I7-MIN%'").Length)
+        Assert.Equal(3, ReportRows(f.ReportViewer1).Select("kodebrg like 'I7-MIN%'").Length)
         f.Button1.PerformClick()
         Dim listed = ReportRows(f.ReportViewer1).Select("kodebrg like 'I7-MIN%'").Select(Function(r) r(0)).ToList()
         f.Close()
@@ -214,13 +218,16 @@ Public Class StokTests
         Assert.Equal("0,5,-3,7", Saldos("I7-MIN1"))
         Assert.Equal(7.0, Db.Scalar("select stok1 from masterbrg where kodebrg='I7-MIN1'"))
         Assert.Equal("0,-2", Saldos("I7-MIN2"))
-        Assert.Equal({"I7-MIN2"}, listed)
+        Assert.Equal("-3", Saldos("I7-MIN3"))
+        Assert.Equal(-3.0, Db.Scalar("select stok1 from masterbrg where kodebrg='I7-MIN3'"))
+        Assert.Equal({"I7-MIN2", "I7-MIN3"}, listed)
     End Sub
 
     <Fact>
     Sub KartuStok_ShowsTheCard_HitungUlangRebuildsTheChain()
         Item("I7-KARTU", 1)
         Card("I7-KARTU", 4, 0, 0, 1)
+        Db.Exec("update kartustok1 set keluar=1 where kodebrg='I7-KARTU' and noreferensi='SALDOAWAL'")
         Dim f As New KartuStokForm
         f.Show()
         f.FilterTxt.Text = "I7-KARTU"
@@ -233,8 +240,9 @@ Public Class StokTests
         Assert.EndsWith("Report_KartuStok.rdlc", f.ReportViewer1.LocalReport.ReportPath)
         Assert.Equal({"SALDOAWAL", "I7", "I7"}, shown.Rows.Cast(Of DataRow).Select(Function(r) r("NoReferensi")))
         Assert.Contains(said, Function(s) s.StartsWith("Hitung Ulang"))
-        Assert.Equal("0,4,3", Saldos("I7-KARTU"))
-        Assert.Equal(3.0, Db.Scalar("select stok1 from masterbrg where kodebrg='I7-KARTU'"))
+        ' The first row's own outgoing quantity is taken off.
+        Assert.Equal("-1,3,2", Saldos("I7-KARTU"))
+        Assert.Equal(2.0, Db.Scalar("select stok1 from masterbrg where kodebrg='I7-KARTU'"))
     End Sub
 
     <Fact>
@@ -338,6 +346,14 @@ Public Class StokTests
         Ui.Run(Sub() f.SaveUpdateBtn.PerformClick())
         f.ComboStok.SelectedIndex = 3
         Ui.Run(Sub() f.SaveUpdateBtn.PerformClick())
+        ' A location picked before a search stays picked; its own stock is shown and saved.
+        Db.Exec("update masterbrg set stok3=5 where kodebrg='I7-ADJ'; delete from kartustok3 where kodebrg='I7-ADJ'")
+        f.ComboStok.SelectedIndex = 2
+        f.CariTxt.Text = "I7-ADJ"
+        f.UpdateStokBtn.PerformClick()
+        Dim shown = f.StokTxt.DoubleValue
+        f.StokTxt.Text = "8"
+        Ui.Run(Sub() f.SaveUpdateBtn.PerformClick())
         f.Dispose()
 
         Assert.Contains(said, Function(s) s.StartsWith("Update Stok"))
@@ -349,6 +365,8 @@ Public Class StokTests
         ' Location 4 is not in company.sync_data, so nothing is booked there.
         Assert.Equal(0.0, Db.Scalar("select stok4 from masterbrg where kodebrg='I7-ADJ'"))
         Assert.Equal(0L, Db.Scalar("select count(*) from kartustok4 where kodebrg='I7-ADJ'"))
+        Assert.Equal(5.0, shown)
+        Assert.Equal("8|7", CStr(Db.Scalar("select concat(stok3,'|',stok1) from masterbrg where kodebrg='I7-ADJ'")))
     End Sub
 
     <Fact>
