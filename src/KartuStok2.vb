@@ -59,10 +59,8 @@ Public Class KartuStok2
         ViewBarang()
         DataGridView1.DataSource = DBarang
 
-        If DataGridView1.Columns.Count > 2 Then
-            DataGridView1.Columns(1).Width = 200
-            DataGridView1.Columns(2).Width = 150
-        End If
+        DataGridView1.Columns(1).Width = 200
+        DataGridView1.Columns(2).Width = 150
 
 
         Me.Cursor = Cursors.Default
@@ -131,17 +129,16 @@ Public Class KartuStok2
     End Sub
 
     ''' <summary>
-    ''' Callers cannot await this Async Sub, so they continue before the rows are loaded into
-    ''' DBarang.
+    ''' The rows are loaded into DBarang before this returns, so callers can use them at once.
     ''' </summary>
-    Async Sub ViewBarang(Optional ByVal Kodebarang As String = "", Optional ByVal NamaBarang As String = "", Optional ByVal Kelompok As String = "")
+    Sub ViewBarang(Optional ByVal Kodebarang As String = "", Optional ByVal NamaBarang As String = "", Optional ByVal Kelompok As String = "")
         DBarang.Rows.Clear()
         ' This query always reads kartustok1. It keeps the highest-id row per item as the latest
         ' balance and lists only items whose balance differs from stok1.
         Dim SQL As String = "SELECT a.kodebrg,b.namabrg,a.saldo,b.stok1 FROM kartustok1 a INNER JOIN masterbrg b ON a.kodebrg=b.kodebrg 
 WHERE  a.Id IN (SELECT MAX(id) FROM kartustok1 GROUP BY kodebrg) AND a.saldo<>b.stok1"
 
-        DBarang.Load(Await MySqlHelper.ExecuteReaderAsync(varConString, SQL))
+        DBarang.Load(MySqlHelper.ExecuteReader(varConString, SQL))
     End Sub
 
 
