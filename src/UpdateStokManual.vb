@@ -106,21 +106,8 @@ Public Class UpdateStokManual
         GroupBox1.Visible = True
         KodebrgTxt.Text = DGV.Rows(DGV.CurrentRow.Index).Cells(0).Value
         NamaBrgTxt.Text = DGV.Rows(DGV.CurrentRow.Index).Cells(1).Value
-        ' This uses the combo's location. Index 0 to 2 shows columns 4 to 6, and any other
-        ' index shows column 7.
-        If ComboStok.SelectedIndex + 1 = 1 Then
-            StokTxt.Text = DGV.Rows(DGV.CurrentRow.Index).Cells(4).Value
-        Else
-            If ComboStok.SelectedIndex + 1 = 2 Then
-                StokTxt.Text = DGV.Rows(DGV.CurrentRow.Index).Cells(5).Value
-            Else
-                If ComboStok.SelectedIndex + 1 = 3 Then
-                    StokTxt.Text = DGV.Rows(DGV.CurrentRow.Index).Cells(6).Value
-                Else
-                    StokTxt.Text = DGV.Rows(DGV.CurrentRow.Index).Cells(7).Value
-                End If
-            End If
-        End If
+        ' The combo's location picks the stock column, as when the combo changes.
+        ComboStok_SelectedIndexChanged(ComboStok, EventArgs.Empty)
     End Sub
     Private Sub SaveUpdateBtn_Click(sender As Object, e As EventArgs) Handles SaveUpdateBtn.Click
         ' The combo index maps to the location number, so the first alias is location 1 (stok1)
@@ -144,7 +131,7 @@ Public Class UpdateStokManual
                     KartudanStok.LastStok(KodebrgTxt.Text, IdLokasi)
                     ' The current balance is used as is before the difference is taken, so
                     ' fractional stock is kept.
-                    stokda = CDbl(KartudanStok.FSaldo)
+                    stokda = KartudanStok.FSaldo
                     HPP = KartudanStok.FHargaPokok
                     NewStok = Me.StokTxt.DoubleValue
                     ' A negative quantity posts nothing to the ledger.
