@@ -45,7 +45,7 @@ Public Class SaleTests
 
     Shared Function Receipt(key As String) As String
         Dim folder = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "spool", "PDF")
-        Return IO.Directory.GetFiles(folder).Select(Function(f) IO.File.ReadAllText(f)).LastOrDefault(Function(t) t.Contains(key))
+        Return IO.Directory.GetFiles(folder).OrderBy(Function(f) f).Select(Function(f) IO.File.ReadAllText(f)).LastOrDefault(Function(t) t.Contains(key))
     End Function
 
     <Fact>
