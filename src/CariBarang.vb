@@ -117,6 +117,7 @@ Public Class CariBarang
     End Sub
 
     Private Sub UpdateStokBtn_Click(sender As Object, e As EventArgs) Handles UpdateStokBtn.Click
+        If DGV.CurrentRow Is Nothing Then Exit Sub
         GroupBox1.Visible = True
         KodebrgTxt.Text = DGV.Rows(DGV.CurrentRow.Index).Cells(0).Value
         NamaBrgTxt.Text = DGV.Rows(DGV.CurrentRow.Index).Cells(1).Value
@@ -136,16 +137,14 @@ Public Class CariBarang
 
     Private Sub SaveUpdateBtn_Click(sender As Object, e As EventArgs) Handles SaveUpdateBtn.Click
 
-        If MasterBrg.Company.idToko = 1 Then
-            ' The column name is built from idToko (1 gives stok1). Both values are escaped
-            ' because they are spliced into the SQL text.
-            MasterBrg.ExecSQL(String.Format("Update masterbrg SET stok{0}='{1}' Where kodebrg='{2}'", MasterBrg.Company.idToko, MySql.Data.MySqlClient.MySqlHelper.EscapeString(StokTxt.Text), MySql.Data.MySqlClient.MySqlHelper.EscapeString(KodebrgTxt.Text)))
-            MessageBox.Show("Stok Sudah DiUpdate", "Update Stok", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            GroupBox1.Visible = False
-            ' Setting the text raises TextChanged, which requeries so the grid shows the new
-            ' count.
-            CariTxt.Text = NamaBrgTxt.Text
-        End If
+        ' The column name is built from idToko (1 gives stok1, 2 gives stok2). Both values are
+        ' escaped because they are spliced into the SQL text.
+        MasterBrg.ExecSQL(String.Format("Update masterbrg SET stok{0}='{1}' Where kodebrg='{2}'", MasterBrg.Company.idToko, MySql.Data.MySqlClient.MySqlHelper.EscapeString(StokTxt.Text), MySql.Data.MySqlClient.MySqlHelper.EscapeString(KodebrgTxt.Text)))
+        MessageBox.Show("Stok Sudah DiUpdate", "Update Stok", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        GroupBox1.Visible = False
+        ' Setting the text raises TextChanged, which requeries so the grid shows the new
+        ' count.
+        CariTxt.Text = NamaBrgTxt.Text
 
     End Sub
 
