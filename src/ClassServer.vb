@@ -50,9 +50,10 @@ Public Class ClassServer
             Dim MyPort As UInt32 = 3306
             UInt32.TryParse(Server(3), MyPort)
             .Port = MyPort
-            .SslMode = MySqlSslMode.None
-            ' With SSL off, accounts using sha256-based authentication cannot log in unless the
-            ' client may fetch the server's RSA public key.
+            ' SSL is used whenever the server offers it. With a server that offers none, accounts
+            ' using sha256-based authentication cannot log in unless the client may fetch the
+            ' server's RSA public key.
+            .SslMode = MySqlSslMode.Preferred
             .AllowPublicKeyRetrieval = True
             KoneksiServer.ConnectionString = .ConnectionString
         End With
