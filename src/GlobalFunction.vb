@@ -150,8 +150,15 @@ Module GlobalFunction
                 stream.Close()
             Catch ex As Exception
                 'we couldn't open it
-                bResult = False
+                bResult = True
             End Try
+            ' A file that cannot be opened for writing, such as one another program holds open, is
+            ' left as it is.
+            If bResult Then
+                oExcel.Quit()
+                MessageBox.Show(String.Format("File {0} Tidak Bisa Ditulis", L1), "Ekspor Data", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
 
             If File.Exists(L1) Then File.Delete(L1)
 
